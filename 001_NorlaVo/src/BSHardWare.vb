@@ -1,0 +1,113 @@
+Imports System.Runtime.InteropServices
+Imports System.Management
+Imports System.Security.Cryptography
+Imports System
+Public Class BSHardWare
+    ''' <summary>
+    ''' Caches the identifier for the life of the process, so once any branch sets it every later
+    ''' call returns the same value without touching WMI or the registry.
+    ''' </summary>
+    Private Shared Mystr As String = ""
+    Public Shared Function GetNetWork() As String
+        If Mystr <> "" Then Return Mystr
+        Try
+            Dim sql As New ManagementObjectSearcher("select      *      from      Win32_NetworkAdapterConfiguration")
+            Dim result As ManagementObject
+            Dim sql2 As New ManagementObjectSearcher("Select MACAddress from  Win32_NetworkAdapter  WHERE  NetConnectionStatus   =   2")
+            Dim result2 As ManagementObject
+            Dim intI As Integer = -1
+            ' Only IP-enabled adapters count, and the first one in WMI enumeration order with an
+            ' acceptable MAC wins.
+            For Each result In sql.Get()
+                If CBool(result("IPEnabled")) Then
+                    intI = intI + 1
+                    ' An empty MAC and this one fixed value are both rejected.
+                    If DP(result("MACAddress")) <> "" And DP(result("MACAddress")) <> "4D-69-63-72-6F-73-6F-66-74-20-50-72-6F-78-79-20-4D-61-63-20-41-64-64-72-65-73-73" Then
+                        Mystr = DP(result("MACAddress"))
+                        Return Mystr
+                    End If
+                End If
+            Next
+            result = Nothing
+            sql = Nothing
+            result2 = Nothing
+            sql2 = Nothing
+        Catch ex As Exception
+        End Try
+        ' Reached when no adapter qualifies or WMI throws; a random identifier kept under HKCU is
+        ' used instead, so it survives restarts.
+        Try
+            If GetId() <> "" Then
+
+                Mystr = GetId()
+                Return Mystr
+            Else
+                Dim ra As New Random
+                ' Eight digits followed by five, e.g. 12345678 and 54321 give "1234567854321"; the
+                ' upper bounds are exclusive.
+                SetId(ra.Next(10000000, 99999999).ToString & ra.Next(10000, 99999).ToString)
+                ' Reads back from the registry so the cached value matches what was stored.
+                Mystr = GetId()
+                Return Mystr
+            End If
+        Catch ex As Exception
+            GoTo L1
+        End Try
+        Return Mystr
+L1:
+        ' Used only when the registry cannot be read or written; this value is not saved, so a new
+        ' run gets a different one.
+        Dim rr As New Random
+        Mystr = rr.Next(10000000, 99999999).ToString
+        Return Mystr
+    End Function
+    ''' <summary>
+    ''' WMI returns a String array for some properties; its elements are joined. Nothing, or any
+    ''' conversion error, yields "".
+    ''' </summary>
+    Private Shared Function DP(ByVal Value) As String
+        Dim s As String = ""
+        Try
+            Select Case VarType(Value)
+                Case VariantType.Object
+                    s = ""
+                Case VariantType.String + VariantType.Array
+                    Dim X As Integer = 0
+                    Dim Y As Integer = Value.Length() - 1
+                    For X = 0 To Y
+                        s = s & Value(X)
+                    Next X
+                Case Else
+                    s = Value
+            End Select
+            Return Trim(s)
+        Catch
+        End Try
+        Return ""
+    End Function
+    Private Shared Function GetId() As String
+        Dim myt As String = ""
+        Dim myreg As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser
+        Dim myzc As String = "Software\SampleVendor\Client"
+        Dim reg As Microsoft.Win32.RegistryKey = myreg.OpenSubKey(myzc, True)
+        ' Reading also creates the key when it is absent, which needs write access to HKCU.
+        If reg Is Nothing Then reg = myreg.CreateSubKey(myzc)
+        If reg.GetValue("Id") Is Nothing Then
+            myt = ""
+        Else
+            myt = reg.GetValue("Id")
+        End If
+        Return myt
+    End Function
+    Private Shared Sub SetId(ByVal PassId As String)
+        Dim myreg As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser
+        Dim myzc As String = "Software\SampleVendor\Client"
+        Dim reg As Microsoft.Win32.RegistryKey = myreg.OpenSubKey(myzc, True)
+        If reg Is Nothing Then reg = myreg.CreateSubKey(myzc)
+        If reg.GetValue("Id") Is Nothing Then
+            reg.SetValue("Id", PassId)
+        Else
+            reg.SetValue("Id", PassId)
+        End If
+    End Sub
+End Class
