@@ -69,7 +69,7 @@ Public Class BSLabel
     End Property
 
     '文字设置
-    Private _BSTextFontLeft As Font = New Font(CAPTION_FONT, 10, FontStyle.Bold)
+    Private _BSTextFontLeft As Font = New Font(My.MySettings.Default.DefaultFont, 10, FontStyle.Bold)
     Public Property BSTextFontLeft As Font
         Get
             Return _BSTextFontLeft
@@ -106,7 +106,7 @@ Public Class BSLabel
 
 
     '文字设置
-    Private _BSTextFont As Font = New Font(CAPTION_FONT, 10, FontStyle.Bold)
+    Private _BSTextFont As Font = New Font(My.MySettings.Default.DefaultFont, 10, FontStyle.Bold)
     Public Property BSTextFont As Font
         Get
             Return _BSTextFont
@@ -143,7 +143,7 @@ Public Class BSLabel
 
 
     '文字设置
-    Private _BSTextFontRight As Font = New Font(CAPTION_FONT, 10, FontStyle.Bold)
+    Private _BSTextFontRight As Font = New Font(My.MySettings.Default.DefaultFont, 10, FontStyle.Bold)
     Public Property BSTextFontRight As Font
         Get
             Return _BSTextFontRight
@@ -184,7 +184,7 @@ Public Class BSLabel
 
 
     '文字设置
-    Private _BSTextFontRightRight As Font = New Font(CAPTION_FONT, 10, FontStyle.Bold)
+    Private _BSTextFontRightRight As Font = New Font(My.MySettings.Default.DefaultFont, 10, FontStyle.Bold)
     Public Property BSTextFontRightRight As Font
         Get
             Return _BSTextFontRightRight

@@ -45,10 +45,10 @@ Public Class 提示通知信息
             .TextRenderingHint = Drawing.Text.TextRenderingHint.ClearTypeGridFit
             .DrawImage(My.Resources.u4965, New Rectangle(drawLocation.X, drawLocation.Y, 25, 25))
             drawLocation.Offset(30, 0)
-            .DrawString(bsname, New Font(My.Resources.OtherString.字体, 11, FontStyle.Bold), solidTitleTextBrush, drawLocation)
+            .DrawString(bsname, New Font(My.MySettings.Default.DefaultFont, 11, FontStyle.Bold), solidTitleTextBrush, drawLocation)
 
             drawLocation.Offset(0, 50)
-            .DrawString(bstxt, New Font(My.Resources.OtherString.字体, 11), solidTextBrush, drawLocation)
+            .DrawString(bstxt, New Font(My.MySettings.Default.DefaultFont, 11), solidTextBrush, drawLocation)
         End With
     End Sub
 

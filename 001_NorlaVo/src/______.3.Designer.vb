@@ -42,7 +42,7 @@ Partial Class 新建信息模板
         Me.BsButton1.BSLine_FocusedControlColor = System.Drawing.Color.FromArgb(CType(CType(9, Byte), Integer), CType(CType(109, Byte), Integer), CType(CType(207, Byte), Integer))
         Me.BsButton1.BSLine_HeightLightControlColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.BsButton1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BsButton1.Font = New System.Drawing.Font(Global.NorlaVo.My.Resources.OtherString.字体, 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.BsButton1.Font = New System.Drawing.Font(Global.NorlaVo.My.MySettings.Default.DefaultFont, 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.BsButton1.Image = Nothing
         Me.BsButton1.Location = New System.Drawing.Point(540, 288)
         Me.BsButton1.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
@@ -66,7 +66,7 @@ Partial Class 新建信息模板
         Me.BsButton2.BSLine_FocusedControlColor = System.Drawing.Color.FromArgb(CType(CType(9, Byte), Integer), CType(CType(109, Byte), Integer), CType(CType(207, Byte), Integer))
         Me.BsButton2.BSLine_HeightLightControlColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.BsButton2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BsButton2.Font = New System.Drawing.Font(Global.NorlaVo.My.Resources.OtherString.字体, 10.5!, System.Drawing.FontStyle.Bold)
+        Me.BsButton2.Font = New System.Drawing.Font(Global.NorlaVo.My.MySettings.Default.DefaultFont, 10.5!, System.Drawing.FontStyle.Bold)
         Me.BsButton2.Image = Nothing
         Me.BsButton2.Location = New System.Drawing.Point(414, 288)
         Me.BsButton2.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
@@ -101,7 +101,7 @@ Partial Class 新建信息模板
         Me.Controls.Add(Me.BsImgAButton1)
         Me.Controls.Add(Me.BsButton2)
         Me.Controls.Add(Me.BsButton1)
-        Me.Font = New System.Drawing.Font(Global.NorlaVo.My.Resources.OtherString.字体, 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.Font = New System.Drawing.Font(Global.NorlaVo.My.MySettings.Default.DefaultFont, 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.Name = "新建信息"
         Me.ShowIcon = False

@@ -39,7 +39,7 @@ Partial Class 成功通知信息
         Me.BsButton1.BSLine_FocusedControlColor = System.Drawing.Color.FromArgb(CType(CType(9, Byte), Integer), CType(CType(109, Byte), Integer), CType(CType(207, Byte), Integer))
         Me.BsButton1.BSLine_HeightLightControlColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.BsButton1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BsButton1.Font = New System.Drawing.Font(Global.NorlaVo.My.Resources.OtherString.字体, 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.BsButton1.Font = New System.Drawing.Font(Global.NorlaVo.My.MySettings.Default.DefaultFont, 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.BsButton1.Image = Nothing
         Me.BsButton1.Location = New System.Drawing.Point(277, 117)
         Me.BsButton1.Name = "BsButton1"

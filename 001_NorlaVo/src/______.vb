@@ -48,10 +48,10 @@ Public Class 成功通知信息
             .DrawImage(My.Resources.u4974, New Rectangle(drawLocation.X, drawLocation.Y, 25, 25))
             ' Moving 30 to the right leaves 5 pixels between the icon edge and the title.
             drawLocation.Offset(30, 0)
-            .DrawString(bsname, New Font(My.Resources.OtherString.字体, 11, FontStyle.Bold), solidTitleTextBrush, drawLocation)
+            .DrawString(bsname, New Font(My.MySettings.Default.DefaultFont, 11, FontStyle.Bold), solidTitleTextBrush, drawLocation)
 
             drawLocation.Offset(0, 50)
-            .DrawString(bstxt, New Font(My.Resources.OtherString.字体, 11), solidTextBrush, drawLocation)
+            .DrawString(bstxt, New Font(My.MySettings.Default.DefaultFont, 11), solidTextBrush, drawLocation)
         End With
     End Sub
 

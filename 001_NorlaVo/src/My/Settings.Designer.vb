@@ -52,6 +52,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("微软雅黑")>  _
+        Public ReadOnly Property DefaultFont() As String
+            Get
+                Return CType(Me("DefaultFont"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

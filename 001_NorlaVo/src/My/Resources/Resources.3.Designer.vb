@@ -12,7 +12,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1559() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2520), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2520), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -22,7 +22,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1560() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2534), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2534), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -32,7 +32,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1570() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2548), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2548), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -42,7 +42,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1586() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2562), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2562), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -52,7 +52,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1593() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2576), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2576), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -62,7 +62,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1635() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2590), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2590), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -72,7 +72,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1636() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2604), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2604), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -82,7 +82,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1659() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2618), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2618), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -92,7 +92,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1671() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2632), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2632), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -102,7 +102,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1688() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2646), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2646), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -112,7 +112,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1690() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2660), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2660), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -122,7 +122,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1697() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2674), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2674), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -132,7 +132,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u170() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2688), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2688), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -142,7 +142,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1709() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2700), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2700), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -152,7 +152,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1710() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2714), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2714), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -162,7 +162,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1715() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2728), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2728), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -172,7 +172,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u174() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2742), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2742), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -182,7 +182,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u175() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2754), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2754), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -192,7 +192,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1768() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2766), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2766), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -202,7 +202,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1770() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2780), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2780), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -212,7 +212,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u178() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2794), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2794), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -222,7 +222,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u182() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2806), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2806), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -232,7 +232,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1825() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2818), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2818), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -242,7 +242,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1857() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2832), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2832), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -252,7 +252,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1881() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2846), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2846), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -262,7 +262,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u19() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2860), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2860), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -272,7 +272,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1910() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2870), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2870), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -282,7 +282,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1959() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2884), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2884), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -292,7 +292,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1970() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2898), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2898), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -302,7 +302,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u1989() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2912), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2912), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -312,7 +312,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2016() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2926), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2926), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -322,7 +322,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2028() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2940), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2940), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -332,7 +332,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2031() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2954), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2954), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -342,7 +342,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2078() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2968), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2968), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -352,7 +352,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2081() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2982), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2982), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -362,7 +362,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u209() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(2996), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(2996), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -372,7 +372,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2091() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3008), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3008), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -382,7 +382,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2108() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3022), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3022), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -392,7 +392,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2109() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3036), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3036), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -402,7 +402,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2126() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3050), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3050), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -412,7 +412,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2146() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3064), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3064), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -422,7 +422,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2149() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3078), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3078), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -432,7 +432,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2154() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3092), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3092), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -442,7 +442,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2161() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3106), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3106), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -452,7 +452,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2165() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3120), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3120), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -462,7 +462,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2198() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3134), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3134), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -472,7 +472,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2260() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3148), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3148), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -482,7 +482,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2265() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3162), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3162), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -492,7 +492,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2271() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3176), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3176), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -502,7 +502,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2272() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3190), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3190), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -512,7 +512,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2291() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3204), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3204), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -522,7 +522,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2299() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3218), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3218), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -532,7 +532,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2301() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3232), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3232), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -542,7 +542,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2302() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3246), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3246), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -552,7 +552,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2306() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3260), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3260), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -562,7 +562,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2330() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3274), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3274), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -572,7 +572,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2331() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3288), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3288), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -582,7 +582,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2333() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3302), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3302), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -592,7 +592,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2376() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3316), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3316), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -602,7 +602,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u238() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3330), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3330), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -612,7 +612,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2380() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3342), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3342), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -622,7 +622,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2387() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3356), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3356), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -632,7 +632,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u2462() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringDecoder.Strings.GetString(3370), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(3370), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property

@@ -7,7 +7,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u558_seg1() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(6962), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(6962), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -17,7 +17,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u558_seg2() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(6984), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(6984), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -27,7 +27,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u558_seg3() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7006), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7006), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -37,7 +37,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u558_seg4() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7028), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7028), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -47,7 +47,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u559() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7050), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7050), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -57,7 +57,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u560() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7062), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7062), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -67,7 +67,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u563() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7074), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7074), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -77,7 +77,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u563p000() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7086), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7086), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -87,7 +87,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u563p001() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7106), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7106), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -97,7 +97,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u563p002() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7126), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7126), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -107,7 +107,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u566() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7146), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7146), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -117,7 +117,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u566p000() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7158), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7158), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -127,7 +127,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5686() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7178), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7178), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -137,7 +137,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u572() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7192), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7192), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -147,7 +147,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5722() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7204), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7204), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -157,7 +157,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u573() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7218), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7218), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -167,7 +167,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5731() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7230), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7230), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -177,7 +177,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u577() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7244), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7244), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -187,7 +187,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5779() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7256), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7256), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -197,7 +197,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5791() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7270), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7270), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -207,7 +207,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5796() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7284), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7284), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -217,7 +217,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u580() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7298), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7298), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -227,7 +227,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5801() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7310), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7310), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -237,7 +237,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5806() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7324), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7324), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -247,7 +247,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5811() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7338), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7338), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -257,7 +257,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5816() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7352), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7352), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -267,7 +267,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u582() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7366), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7366), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -277,7 +277,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5825() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7378), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7378), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -287,7 +287,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5826() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7392), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7392), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -297,7 +297,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u586() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7406), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7406), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -307,7 +307,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5879() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7418), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7418), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -317,7 +317,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5881p000() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7432), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7432), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -327,7 +327,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5881p001() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7454), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7454), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -337,7 +337,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5881p002() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7476), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7476), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -347,7 +347,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5881p003() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7498), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7498), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -357,7 +357,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5881p004() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7520), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7520), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -367,7 +367,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5881p005() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7542), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7542), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -377,7 +377,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5881p006() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7564), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7564), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -387,7 +387,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5881p007() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7586), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7586), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -397,7 +397,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5882p000() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7608), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7608), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -407,7 +407,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5882p001() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7630), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7630), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -417,7 +417,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5882p002() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7652), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7652), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -427,7 +427,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5882p003() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7674), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7674), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -437,7 +437,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5882p004() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7696), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7696), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -447,7 +447,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5882p005() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7718), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7718), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -457,7 +457,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5882p006() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7740), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7740), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -467,7 +467,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5882p007() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7762), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7762), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -477,7 +477,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5882p008() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7784), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7784), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -487,7 +487,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5884() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7806), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7806), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -497,7 +497,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5889() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7820), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7820), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -507,7 +507,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u589() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7834), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7834), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -517,7 +517,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5890() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7846), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7846), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -527,7 +527,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5895() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7860), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7860), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -537,7 +537,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5912() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7874), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7874), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -547,7 +547,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5913() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7888), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7888), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -557,7 +557,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5914() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7902), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7902), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -567,7 +567,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5927() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7916), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7916), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -577,7 +577,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u594() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7930), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7930), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -587,7 +587,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5942() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7942), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7942), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -597,7 +597,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u5953() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7956), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7956), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -607,7 +607,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u6069() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7970), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7970), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
@@ -617,7 +617,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property u610() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject(StringProtection.StringDecoder.GetString(7984), resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject(fSxStKlmqHyEdGRUYu.m4bpguG5abU260W8Ln.iAGT7PZUW(7984), resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
