@@ -129,20 +129,28 @@ Public Class StatisticalCardTests
 End Class
 
 Public Class DialogTests
+    ''' <summary>
+    ''' Opens the dialog as a caller does, draws it once shown and clicks the button. The drawing
+    ''' is checked after the dialog has closed, so a failure can't stop its modal loop.
+    ''' </summary>
     Private Shared Function Answer(ByVal dialog As Form, ByVal button As String) As DialogResult
+        Dim shown As Bitmap = Nothing
+        Dim result As DialogResult
         Using dialog
             AddHandler dialog.Shown, Sub()
-                                         Using bmp As Bitmap = Snapshot(dialog)
-                                             ' The 25x25 icon at (20,20), its scaled edges blended,
-                                             ' the title at (50,20) and the message at (50,70).
-                                             Assert.Equal(17 * 17, Count(bmp, Placeholder, New Rectangle(24, 24, 17, 17)))
-                                             Assert.True(Count(bmp, Color.White, New Rectangle(50, 20, 120, 20)) < 20 * 120)
-                                             Assert.True(Count(bmp, Color.White, New Rectangle(50, 70, 120, 20)) < 20 * 120)
-                                         End Using
+                                         shown = Snapshot(dialog)
                                          Member(Of Button)(dialog, button).PerformClick()
                                      End Sub
-            Return dialog.ShowDialog()
+            result = dialog.ShowDialog()
         End Using
+        Using shown
+            ' The 25x25 icon at (20,20), its scaled edges blended, the title at (50,20) and the
+            ' message at (50,70).
+            Assert.Equal(17 * 17, Count(shown, Placeholder, New Rectangle(24, 24, 17, 17)))
+            Assert.True(Count(shown, Color.White, New Rectangle(50, 20, 120, 20)) < 20 * 120)
+            Assert.True(Count(shown, Color.White, New Rectangle(50, 70, 120, 20)) < 20 * 120)
+        End Using
+        Return result
     End Function
 
     <Fact>
@@ -164,15 +172,16 @@ Public Class DialogTests
             Assert.NotNull(form.BsImgAButton1.BackgroundImage)
             Assert.NotNull(form.BsImgAButton1.CBtnjinru)
             Assert.NotNull(form.BsImgAButton1.CBtnanxia)
-            Dim saved As Integer = 0
-            AddHandler form.BsButton1.Click, Sub() saved += 1
+            Dim clicks As String = ""
+            AddHandler form.BsButton1.Click, Sub() clicks &= "save "
+            AddHandler form.BsButton2.Click, Sub() clicks &= "cancel "
             AddHandler form.Shown, Sub()
                                        form.BsButton1.PerformClick()
+                                       form.BsButton2.PerformClick()
                                        Raise(form.BsImgAButton1, "OnClick", EventArgs.Empty)
                                    End Sub
             Assert.Equal(DialogResult.No, form.ShowDialog())
-            Assert.Equal(1, saved)
-            Assert.Equal("取消", form.BsButton2.Text)
+            Assert.Equal("save cancel ", clicks)
         End Using
     End Sub
 End Class
