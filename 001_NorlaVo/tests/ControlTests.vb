@@ -74,15 +74,9 @@ Public Class CodeTests
             Using bmp As Bitmap = Snapshot(code)
                 ' Characters start at x 3, 15, 27 and 39, at y 7.
                 For i As Integer = 0 To 3
-                    Dim red As Boolean = False
-                    Dim black As Boolean = False
-                    For x As Integer = 3 + i * 12 To 3 + i * 12 + 10
-                        For y As Integer = 7 To 22
-                            Dim c As Color = bmp.GetPixel(x, y)
-                            If Near(c, Color.FromArgb(166, 8, 8), 40) Then red = True
-                            If Near(c, Color.Black, 40) Then black = True
-                        Next
-                    Next
+                    Dim box As New Rectangle(3 + i * 12, 7, 11, 16)
+                    Dim red As Boolean = Count(bmp, Color.FromArgb(166, 8, 8), box, 40) > 0
+                    Dim black As Boolean = Count(bmp, Color.Black, box, 40) > 0
                     Assert.Equal(i Mod 2 = 0, red)
                     Assert.Equal(i Mod 2 = 1, black)
                 Next

@@ -17,7 +17,7 @@ Friend Module Drive
 
     ''' <summary>The control's own designer timer, by its field name.</summary>
     Friend Function TimerOf(ByVal control As Control, ByVal name As String) As Timer
-        Return CType(control.GetType().GetProperty(name, Members).GetValue(control), Timer)
+        Return Member(Of Timer)(control, name)
     End Function
 
     Friend Sub Tick(ByVal control As Control, ByVal name As String, ByVal times As Integer)
@@ -35,4 +35,22 @@ Friend Module Drive
     Friend Function Near(ByVal actual As Color, ByVal expected As Color, Optional ByVal tolerance As Integer = 12) As Boolean
         Return Math.Abs(CInt(actual.R) - expected.R) <= tolerance AndAlso Math.Abs(CInt(actual.G) - expected.G) <= tolerance AndAlso Math.Abs(CInt(actual.B) - expected.B) <= tolerance
     End Function
+
+    Friend Function Member(Of T)(ByVal owner As Object, ByVal name As String) As T
+        Return CType(owner.GetType().GetProperty(name, Members).GetValue(owner), T)
+    End Function
+
+    ''' <summary>How many pixels of the area are near the colour.</summary>
+    Friend Function Count(ByVal bmp As Bitmap, ByVal color As Color, ByVal area As Rectangle, Optional ByVal tolerance As Integer = 12) As Integer
+        Dim n As Integer = 0
+        For x As Integer = area.Left To area.Right - 1
+            For y As Integer = area.Top To area.Bottom - 1
+                If Near(bmp.GetPixel(x, y), color, tolerance) Then n += 1
+            Next
+        Next
+        Return n
+    End Function
+
+    ''' <summary>The resources' placeholder picture is plain silver.</summary>
+    Friend ReadOnly Placeholder As Color = Color.FromArgb(192, 192, 192)
 End Module

@@ -1,25 +1,3 @@
-Imports System.Reflection
-
-Friend Module Look
-    Friend Function Member(Of T)(ByVal owner As Object, ByVal name As String) As T
-        Return CType(owner.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(owner), T)
-    End Function
-
-    ''' <summary>How many pixels of the area are near the colour.</summary>
-    Friend Function Count(ByVal bmp As Bitmap, ByVal color As Color, ByVal area As Rectangle, Optional ByVal tolerance As Integer = 12) As Integer
-        Dim n As Integer = 0
-        For x As Integer = area.Left To area.Right - 1
-            For y As Integer = area.Top To area.Bottom - 1
-                If Near(bmp.GetPixel(x, y), color, tolerance) Then n += 1
-            Next
-        Next
-        Return n
-    End Function
-
-    ''' <summary>The resources' placeholder picture is plain silver.</summary>
-    Friend ReadOnly Placeholder As Color = Color.FromArgb(192, 192, 192)
-End Module
-
 Public Class ImgAButtonTests
     <Fact>
     Public Sub ShowsNormalHoverPressedAndNormalPictures()
