@@ -137,14 +137,14 @@ unsigned int GetPrivateProfileStringA(const char *section, const char *key, cons
     }
     trim(&start, &end);
     n = (size_t)(end - start);
-    if (size == 0) {
-        unload(&pr);
-        return 0;
+    if (size == 0)
+        n = 0;
+    else {
+        if (n > size - 1)
+            n = size - 1;
+        memcpy(buffer, start, n);
+        buffer[n] = '\0';
     }
-    if (n > size - 1)
-        n = size - 1;
-    memcpy(buffer, start, n);
-    buffer[n] = '\0';
     unload(&pr);
     return (unsigned int)n;
 }

@@ -68,10 +68,6 @@ Friend NotInheritable Class GDIHelper
         End Using
     End Sub
 
-    Public Shared Sub FillEllipse(ByVal g As Graphics, ByVal rect As Rectangle, ByVal color As Color)
-        FillEllipse(g, CType(rect, RectangleF), color)
-    End Sub
-
     Public Shared Sub FillEllipse(ByVal g As Graphics, ByVal rect As RectangleF, ByVal color As Color)
         Using brush As New SolidBrush(color)
             g.FillEllipse(brush, rect)
