@@ -149,14 +149,13 @@ Public Property BSCheck() As Boolean
             Return _Check
         End Get
         Set(ByVal value As Boolean)
-            ' Every setter raises its events before the field is assigned, so handlers still read
-            ' the old value.
+            ' The field is assigned before the events are raised, so handlers read the new value.
             If Not _Check = value Then
+                _Check = value
                 RaiseEvent BSChange()
                 RaiseEvent BSCheckChange()
                 Invalidate()
             End If
-            _Check = value
             ' The timer starts even when the value is unchanged. Each 10 ms tick moves the knob 5
             ' pixels until it reaches its end, then the timer stops itself.
             Timer1.Start()

@@ -108,6 +108,7 @@ Partial Public Class BSCode
 
     Private Sub DrawBorder(ByVal g As System.Drawing.Graphics)
         GDIHelper.InitializeGraphics(g)
+        g.Clear(ColorTranslator.FromHtml("#E4E8F3"))
         ' Width-1 and Height-1 keep the right and bottom edges of the border inside the client
         ' area.
         Dim rect As Rectangle = New Rectangle(0, 0, Me.Width - 1, Me.Height - 1)
@@ -164,8 +165,6 @@ Partial Public Class BSCode
         Dim bgBrush = New SolidBrush(Color.Black)
         Dim frBrush = New SolidBrush(Color.FromArgb(166, 8, 8))
 
-        g.Clear(ColorTranslator.FromHtml("#E4E8F3"))
-
         Dim codeArry As Char() = checkCode.ToCharArray()
         For i As Integer = 0 To codeArry.Length - 1
             If codeArry(i) >= "0"c AndAlso codeArry(i) <= "9"c Then
@@ -176,6 +175,10 @@ Partial Public Class BSCode
                 g.DrawString(codeArry(i).ToString(), codeFont, bgBrush, 3 + i * 12, Me.Height / 2 - 8)
             End If
         Next
+        image.Dispose()
+        codeFont.Dispose()
+        bgBrush.Dispose()
+        frBrush.Dispose()
     End Sub
 
 End Class

@@ -189,6 +189,7 @@ Public Class BSImgAutoButton
             ' its own transparency.
             Bm.SetColorMatrix(New ColorMatrix() With {.Matrix33 = CSng(_BSpacity)})
             g.DrawImage(_BSIcoImageLeft, New Rectangle(xianshi.X, xianshi.Y, _BSIcoSizeLeft.Width, _BSIcoSizeLeft.Height), 0, 0, _BSIcoImageLeft.Width, _BSIcoImageLeft.Height, GraphicsUnit.Pixel, Bm)
+            Bm.Dispose()
         End If
     End Sub
 

@@ -384,6 +384,8 @@ Public Class BSLabel
                     Dim sb As SolidBrush = New SolidBrush(Me.BSTextColorLeft)
 
                     g.DrawString(BSTextLeft, BSTextFontLeft, sb, textRect, sf)
+                    sb.Dispose()
+                    sf.Dispose()
                     ' textSize.Width is a Single and is rounded when added to the Integer offset,
                     ' so 37.6 advances by 38. The rectangle is 2 px wider than the advance, so
                     ' neighbouring text rectangles overlap by 2 px when _Offset is 0.
@@ -404,6 +406,8 @@ Public Class BSLabel
                     Dim sb As SolidBrush = New SolidBrush(Me.BSTextColor)
 
                     g.DrawString(BSText, BSTextFont, sb, textRect, sf)
+                    sb.Dispose()
+                    sf.Dispose()
                     startIcoLeft += (textSize.Width + _Offset)
 
                 End If
@@ -422,6 +426,8 @@ Public Class BSLabel
                     Dim sb As SolidBrush = New SolidBrush(Me.BSTextColorRight)
 
                     g.DrawString(BSTextRight, BSTextFontRight, sb, textRect, sf)
+                    sb.Dispose()
+                    sf.Dispose()
                     startIcoLeft += (textSize.Width + _Offset)
 
                 End If
@@ -445,6 +451,8 @@ Public Class BSLabel
                     Dim sb As SolidBrush = New SolidBrush(Me.BSTextColorRightRight)
 
                     g.DrawString(BSTextRightRight, BSTextFontRightRight, sb, textRect, sf)
+                    sb.Dispose()
+                    sf.Dispose()
                     startIcoLeft += (textSize.Width + _Offset)
 
                 End If
@@ -470,6 +478,8 @@ Public Class BSLabel
                     Dim sb As SolidBrush = New SolidBrush(Me.BSTextColorRightRight)
 
                     g.DrawString(BSTextRightRight, BSTextFontRightRight, sb, textRect, sf)
+                    sb.Dispose()
+                    sf.Dispose()
                     startLeft += (textSize.Width + _Offset)
 
                 End If
@@ -495,6 +505,8 @@ Public Class BSLabel
                     Dim sb As SolidBrush = New SolidBrush(Me.BSTextColorRight)
 
                     g.DrawString(BSTextRight, BSTextFontRight, sb, textRect, sf)
+                    sb.Dispose()
+                    sf.Dispose()
                     startLeft += (textSize.Width + _Offset)
 
                 End If
@@ -513,6 +525,8 @@ Public Class BSLabel
                     Dim sb As SolidBrush = New SolidBrush(Me.BSTextColor)
 
                     g.DrawString(BSText, BSTextFont, sb, textRect, sf)
+                    sb.Dispose()
+                    sf.Dispose()
                     startLeft += (textSize.Width + _Offset)
 
                 End If
@@ -531,6 +545,8 @@ Public Class BSLabel
                     Dim sb As SolidBrush = New SolidBrush(Me.BSTextColorLeft)
 
                     g.DrawString(BSTextLeft, BSTextFontLeft, sb, textRect, sf)
+                    sb.Dispose()
+                    sf.Dispose()
                     startLeft += (textSize.Width + _Offset)
 
                 End If
@@ -552,9 +568,10 @@ Public Class BSLabel
     ''' </summary>
     Private Function GetTXTSize(ByVal str As String, ByVal myfont As Font) As SizeF
 
-        Dim Graph As Graphics = Me.CreateGraphics()
-        Dim Size As SizeF = Graph.MeasureString(str, myfont)
-        Return Size
+        Using Graph As Graphics = Me.CreateGraphics()
+            Dim Size As SizeF = Graph.MeasureString(str, myfont)
+            Return Size
+        End Using
 
     End Function
 End Class

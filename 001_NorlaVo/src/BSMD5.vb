@@ -3,20 +3,21 @@ Public Class BSMD5
         Try
             ' ReadWrite sharing lets files that another process holds open for writing still be
             ' hashed.
-            Dim pStream As New IO.FileStream(Path, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
-            ' Loads the whole file into memory; an empty file gives an empty array.
-            Dim ReadBuffer(pStream.Length - 1) As Byte
-            pStream.Read(ReadBuffer, 0, pStream.Length)
-            pStream.Close()
-            pStream.Dispose()
-            Dim pMD5 As System.Security.Cryptography.MD5 = New System.Security.Cryptography.MD5CryptoServiceProvider()
-            Dim pHash() As Byte = pMD5.ComputeHash(ReadBuffer)
-            Dim str As String
-            ' Produces 32 lowercase hex characters; any error returns "" instead.
-            str = BitConverter.ToString(pHash)
-            str = str.Replace("-", "")
-            str = str.ToLower
-            Return str
+            Using pStream As New IO.FileStream(Path, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
+                ' Loads the whole file into memory; an empty file gives an empty array.
+                Dim ReadBuffer(pStream.Length - 1) As Byte
+                pStream.Read(ReadBuffer, 0, pStream.Length)
+                pStream.Close()
+                pStream.Dispose()
+                Dim pMD5 As System.Security.Cryptography.MD5 = New System.Security.Cryptography.MD5CryptoServiceProvider()
+                Dim pHash() As Byte = pMD5.ComputeHash(ReadBuffer)
+                Dim str As String
+                ' Produces 32 lowercase hex characters; any error returns "" instead.
+                str = BitConverter.ToString(pHash)
+                str = str.Replace("-", "")
+                str = str.ToLower
+                Return str
+            End Using
         Catch ex As Exception
             Return ""
         End Try

@@ -22,9 +22,9 @@ Public Class BSProgressBar
         Next
 
         '控制时钟
-        If BSProgressBarPoint.chongzhijishu >= 4 Then
-            ' chongzhijishu is Shared by every BSProgressBar in the process. Once four of the five
-            ' dots have passed the right edge, all dots restart from their staggered start.
+        If mypoint.Sum(Function(p) p.chongzhijishu) >= 4 Then
+            ' Each dot counts its own pass in chongzhijishu. Once four of this bar's five dots
+            ' have passed the right edge, all dots restart from their staggered start.
             mytime = 0
             For i = 0 To mypoint.Length - 1
 
@@ -103,7 +103,7 @@ Public Class BSProgressBarPoint
     Private S1 As Single = 0
     Private S2 As Single = 0
     Private S3 As Single = 0
-    Public Shared chongzhijishu As Long = 0
+    Public chongzhijishu As Long = 0
     Private chongzhi As Boolean = False
 
     Public Sub New(ByVal xuhao As Single)
@@ -138,7 +138,9 @@ Public Class BSProgressBarPoint
             Try
                 Dim x As Single = S1 + S2 + S3
                 Dim y As Single = 0
-                e.Graphics.FillRectangle(New SolidBrush(mycolor), x, y, daxiao.Height, daxiao.Width)
+                Using dotBrush As New SolidBrush(mycolor)
+                    e.Graphics.FillRectangle(dotBrush, x, y, daxiao.Width, daxiao.Height)
+                End Using
             Catch ex As Exception
 
             End Try

@@ -230,8 +230,8 @@ Partial Public Class BSQueryTextBox
 
 
     Private Sub BSQueryTextBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Load sets the default icon, which replaces any BSIcoImage assigned before Load runs.
-        _BSIcoImage = New Bitmap(My.Resources.u275)
+        ' Load sets the default icon only when no BSIcoImage was assigned before Load runs.
+        If _BSIcoImage Is Nothing Then _BSIcoImage = New Bitmap(My.Resources.u275)
     End Sub
 
     Private Sub BSQueryTextBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
@@ -295,6 +295,13 @@ Partial Public Class BSQueryTextBox
         Btn_Rect_right.X = Btn_Rect_right.X + w + BSButtonTextLeft
 
         e.Graphics.DrawString(BSButtonText, BSButtonTextfont, Brush, Btn_Rect_right, GrsF)
+        Pen.Dispose()
+        bush.Dispose()
+        bottombrsh.Dispose()
+        Path.Dispose()
+        Path_left.Dispose()
+        Brush.Dispose()
+        GrsF.Dispose()
 
     End Sub
 
@@ -347,6 +354,7 @@ Partial Public Class BSQueryTextBox
             Label1.Visible = True
         End If
         IsFocused = False
+        queryonfoo = False
     End Sub
 
     Private Sub Label1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseDown
@@ -372,7 +380,7 @@ Partial Public Class BSQueryTextBox
         If e.KeyCode = Keys.Enter Then
             e.Handled = True
             ' KeyDown repeats while Enter is held, so this flag lets only the first KeyDown raise
-            ' the query. KeyUp clears it, giving one query per press.
+            ' the query. KeyUp, or losing focus, clears it, giving one query per press.
             If queryonfoo = False Then
                 ' Here sender is TextEdit1 and e is a KeyEventArgs. From the button, sender is
                 ' Panel3 and e is a MouseEventArgs. Handlers must not assume either type.

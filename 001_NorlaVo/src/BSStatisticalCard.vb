@@ -558,6 +558,7 @@ Partial Public Class BSStatisticalCard
         ' label and value uses its own height, so both bottoms line up even when their heights
         ' differ.
         rally = New Rectangle(BSOffset.Width, Height - BSLineHight - BSOffset.Height - w.Height - 10, w.Width, w.Height)
+        br.Dispose()
         br = New SolidBrush(_TextColorBottomtop1)
         g.DrawString(_TextBottomStrtop1, _TextFontBottomtop1, br, rally, flaga)
         w2 = GetTXTSize(_TextBottomValuetop1, _TextFontBottomtop1)
@@ -567,6 +568,7 @@ Partial Public Class BSStatisticalCard
         Dim TopOffset As Integer = w.Width + w2.Width + 10
         w = GetTXTSize(_TextBottomStrtop2, _TextFontBottomtop2)
         rally = New Rectangle(BSOffset.Width + TopOffset, Height - BSLineHight - BSOffset.Height - w.Height - 10, w.Width, w.Height)
+        br.Dispose()
         br = New SolidBrush(_TextColorBottomtop2)
         g.DrawString(_TextBottomStrtop2, _TextFontBottomtop2, br, rally, flaga)
         w2 = GetTXTSize(_TextBottomValuetop2, _TextFontBottomtop2)
@@ -591,6 +593,7 @@ Partial Public Class BSStatisticalCard
         w = GetTXTSize(_TextTopStr, _TextFontTop)
         ' The title's top edge is BSTextTopHight + BSOffset.Height from the top of the control.
         rally = New Rectangle(BSOffset.Width, BSTextTopHight + BSOffset.Height, w.Width, w.Height)
+        br.Dispose()
         br = New SolidBrush(_TextColorTop)
         g.DrawString(_TextTopStr, _TextFontTop, br, rally, flaga)
         '绘制图标
@@ -614,8 +617,12 @@ Partial Public Class BSStatisticalCard
         ' 10 pixels below the title.
         w = GetTXTSize(_TextTopStrNumber, _TextFontTopNumber)
         rally = New Rectangle(BSOffset.Width, BSTextTopHight + BSOffset.Height + TopOffset, w.Width, w.Height)
+        br.Dispose()
         br = New SolidBrush(_TextColorTopNumber)
         g.DrawString(_TextTopStrNumber, _TextFontTopNumber, br, rally, flaga)
+        br.Dispose()
+        flaga.Dispose()
+        pen.Dispose()
     End Sub
 
 
@@ -628,8 +635,10 @@ Partial Public Class BSStatisticalCard
     Private Function GetTXTSize(ByVal str As String, ByVal myfont As Font) As SizeF
         ' The text is measured with the control's own Graphics so that sizes match what Paint
         ' draws.
-        Dim m_Graphics As Graphics = Me.CreateGraphics()
-        Dim sz As SizeF = m_Graphics.MeasureString(str, myfont)
+        Dim sz As SizeF
+        Using m_Graphics As Graphics = Me.CreateGraphics()
+            sz = m_Graphics.MeasureString(str, myfont)
+        End Using
         ' One pixel is added in each direction so that rounding to an Integer rectangle does not
         ' leave the box narrower than the text, which would clip or wrap it.
         sz.Width += 1

@@ -178,9 +178,9 @@ Public Class BSTopBar
     ''' Working colour used by Paint. jinru moves it down and likai moves it back toward
     ''' BSBackColor.
     ''' </summary>
-    Dim BSColorR As Integer = 250
-    Dim BSColorG As Integer = 251
-    Dim BSColorB As Integer = 252
+    Dim BSColorR As Integer = _BSBackColor.R
+    Dim BSColorG As Integer = _BSBackColor.G
+    Dim BSColorB As Integer = _BSBackColor.B
     ''' <summary>
     ''' Amount added to or taken from each channel on every timer tick.
     ''' </summary>
@@ -216,6 +216,7 @@ Public Class BSTopBar
         ' Both ends of the gradient use the working colour, so the fill is one uniform colour.
         Dim BackGroundBrushInner As LinearGradientBrush = New LinearGradientBrush(BackGroundRectangleInner, Color.FromArgb(Me.BSColorR, Me.BSColorG, Me.BSColorB), Color.FromArgb(Me.BSColorR, Me.BSColorG, Me.BSColorB), LinearGradientMode.Horizontal)
         e.Graphics.FillRectangle(BackGroundBrushInner, BackGroundRectangleInner)
+        BackGroundBrushInner.Dispose()
 
         Dim BSIcoImageSize As Size = Me.BSIcoSize
         Dim IconRegion As Integer = 0
@@ -238,6 +239,8 @@ Public Class BSTopBar
         sfMenu.LineAlignment = StringAlignment.Center
         Dim sbMenu As New SolidBrush(Me.BSTextColor)
         e.Graphics.DrawString(Me.BSText, Me.BSTextFont, sbMenu, drMenuRect, sfMenu)
+        sfMenu.Dispose()
+        sbMenu.Dispose()
 
 
         If Me.BSFrameTop Then
@@ -248,6 +251,7 @@ Public Class BSTopBar
             Dim TopBorder As Pen = New Pen(Me.BSSegmentingLineColor, 1)
 
             e.Graphics.DrawLine(TopBorder, StartPoint, EndPoint)
+            TopBorder.Dispose()
         End If
 
         If Me.BSFrameButton Then
@@ -256,6 +260,7 @@ Public Class BSTopBar
             Dim TopBorder As Pen = New Pen(Me.BSSegmentingLineColor, 1)
 
             e.Graphics.DrawLine(TopBorder, StartPoint, EndPoint)
+            TopBorder.Dispose()
         End If
 
         If Me.BSFrameLeft Then
@@ -264,6 +269,7 @@ Public Class BSTopBar
             Dim TopBorder As Pen = New Pen(Me.BSSegmentingLineColor, 1)
 
             e.Graphics.DrawLine(TopBorder, StartPoint, EndPoint)
+            TopBorder.Dispose()
         End If
 
 
@@ -273,6 +279,7 @@ Public Class BSTopBar
             Dim TopBorder As Pen = New Pen(Me.BSSegmentingLineColor, 1)
 
             e.Graphics.DrawLine(TopBorder, StartPoint, EndPoint)
+            TopBorder.Dispose()
         End If
 
     End Sub
@@ -325,8 +332,8 @@ Public Class BSTopBar
             Me.BSColorB = Me.BSBackColor.B
         End If
 
-        ' Stops once any channel is back at its background value.
-        If Me.BSBackColor.R - Me.BSColorR <= 0 Or Me.BSBackColor.G - Me.BSColorG <= 0 Or Me.BSBackColor.B - Me.BSColorB <= 0 Then
+        ' Stops once every channel is back at its background value.
+        If Me.BSBackColor.R - Me.BSColorR <= 0 And Me.BSBackColor.G - Me.BSColorG <= 0 And Me.BSBackColor.B - Me.BSColorB <= 0 Then
             Me.likai.Enabled = False
         Else
             If Me.BSColorR = Me.BSBackColor.R And Me.BSColorG = Me.BSBackColor.G And Me.BSColorB = Me.BSBackColor.B Then

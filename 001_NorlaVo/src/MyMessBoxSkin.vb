@@ -45,11 +45,18 @@ Public Class 确认继续通知
             .DrawImage(My.Resources.u5210, New Rectangle(locationPoint.X, locationPoint.Y, 25, 25))
             '---------------Text string
             locationPoint.Offset(30, 0)
-            .DrawString(bsname, New Font("微软雅黑", 11, FontStyle.Bold), titleBrush, locationPoint)
+            Using titleFont As New Font("微软雅黑", 11, FontStyle.Bold)
+                .DrawString(bsname, titleFont, titleBrush, locationPoint)
+            End Using
             locationPoint.Offset(0, 50)
-            .DrawString(bstxt, New Font("微软雅黑", 11), messageBrush, locationPoint)
+            Using textFont As New Font("微软雅黑", 11)
+                .DrawString(bstxt, textFont, messageBrush, locationPoint)
+            End Using
 
         End With
+        titleBrush.Dispose()
+        messageBrush.Dispose()
+        borderPen.Dispose()
 
     End Sub
 

@@ -35,7 +35,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Point) '设置值
             If _position <> value Then
-                Refresh()
+                Invalidate()
             End If
 
             _position = value
@@ -55,7 +55,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Color) '设置值
             If _backcolor <> value Then
-                Refresh()
+                Invalidate()
             End If
 
             _backcolor = value
@@ -72,7 +72,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Integer) '设置值
             If _radian <> value Then
-                Refresh()
+                Invalidate()
             End If
 
             _radian = value
@@ -87,7 +87,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Color) '设置值
             If _linecolor <> value Then
-                Refresh()
+                Invalidate()
             End If
             _linecolor = value
 
@@ -101,7 +101,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Integer) '设置值
             If _lineland <> value Then
-                Refresh()
+                Invalidate()
             End If
             _lineland = value
         End Set
@@ -115,7 +115,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Color) '设置值
             If _Lianlinecolor <> value Then
-                Refresh()
+                Invalidate()
             End If
             _Lianlinecolor = value
         End Set
@@ -129,7 +129,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Integer) '设置值
             If _Lianlineland <> value Then
-                Refresh()
+                Invalidate()
             End If
             _Lianlineland = value
 
@@ -146,7 +146,7 @@ Public Class SpecialEffectsPanel
         Set(ByVal value As Integer) '设置值
             If _LianlineLong <> value Then
                 If _LianlineLong = 0 Then _LianlineLong = 1
-                Refresh()
+                Invalidate()
             End If
             _LianlineLong = value
 
@@ -160,7 +160,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Boolean) '设置值
             If _dottedline <> value Then
-                Refresh()
+                Invalidate()
             End If
             _dottedline = value
         End Set
@@ -174,7 +174,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Boolean) '设置值
             If _Selection <> value Then
-                Refresh()
+                Invalidate()
             End If
             _Selection = value
         End Set
@@ -188,7 +188,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Color) '设置值
             If _SelectionColor <> value Then
-                Refresh()
+                Invalidate()
             End If
             _SelectionColor = value
         End Set
@@ -205,7 +205,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Image) '设置值
 
-            Refresh()
+            Invalidate()
             _Image = value
         End Set
     End Property
@@ -218,7 +218,7 @@ Public Class SpecialEffectsPanel
 
         End Get
         Set(ByVal value As ImageLayout) '设置值
-            Refresh()
+            Invalidate()
             _BackgroundImageLayout = value
         End Set
     End Property
@@ -232,7 +232,7 @@ Public Class SpecialEffectsPanel
         Set(ByVal value As String) '设置值
 
             If _columnTxt <> value Then
-                Refresh()
+                Invalidate()
             End If
 
             _columnTxt = value
@@ -248,7 +248,7 @@ Public Class SpecialEffectsPanel
         Set(ByVal value As Size) '设置值
 
             If _imgsize <> value Then
-                Refresh()
+                Invalidate()
             End If
 
             _imgsize = value
@@ -352,7 +352,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Integer) '设置值
             If _SpotNumber <> value Then
-                Refresh()
+                Invalidate()
             End If
 
             _SpotNumber = value
@@ -368,7 +368,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Color) '设置值
             If _Spotcolor <> value Then
-                Refresh()
+                Invalidate()
             End If
 
             _Spotcolor = value
@@ -383,7 +383,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Integer) '设置值
             If _Spotradius <> value Then
-                Refresh()
+                Invalidate()
             End If
 
             _Spotradius = value
@@ -398,7 +398,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Single) '设置值
             If _speed <> value Then
-                Refresh()
+                Invalidate()
             End If
             _speed = value
             ' Velocities are set only when the dots are placed, so a new Speed takes effect only
@@ -414,7 +414,7 @@ Public Class SpecialEffectsPanel
         End Get
         Set(ByVal value As Integer) '设置值
             If _PengZhuangOff <> value Then
-                Refresh()
+                Invalidate()
             End If
             _PengZhuangOff = value
         End Set
@@ -473,9 +473,9 @@ Public Class SpecialEffectsPanel
                     ' leave and re-enter the panel instead of bouncing at the border. Because of
                     ' ElseIf, the Y check runs only on ticks where X is in range.
                     If mySpotList(i).weizhi.X < (0 - PengZhuangOff) Or mySpotList(i).weizhi.X > (Size.Width + PengZhuangOff) Then
-                        mySpotList(i).x = mySpotList(i).x * -1
+                        mySpotList(i).x = If(mySpotList(i).weizhi.X < 0, 1, -1) * Math.Abs(mySpotList(i).x)
                     ElseIf mySpotList(i).weizhi.Y < (0 - PengZhuangOff) Or mySpotList(i).weizhi.Y > (Size.Height + PengZhuangOff) Then
-                        mySpotList(i).y = mySpotList(i).y * -1
+                        mySpotList(i).y = If(mySpotList(i).weizhi.Y < 0, 1, -1) * Math.Abs(mySpotList(i).y)
                     End If
                 Next
             End If

@@ -45,11 +45,18 @@ Public Class 提示通知信息
             .TextRenderingHint = Drawing.Text.TextRenderingHint.ClearTypeGridFit
             .DrawImage(My.Resources.u4965, New Rectangle(drawLocation.X, drawLocation.Y, 25, 25))
             drawLocation.Offset(30, 0)
-            .DrawString(bsname, New Font(My.MySettings.Default.DefaultFont, 11, FontStyle.Bold), solidTitleTextBrush, drawLocation)
+            Using titleFont As New Font(My.MySettings.Default.DefaultFont, 11, FontStyle.Bold)
+                .DrawString(bsname, titleFont, solidTitleTextBrush, drawLocation)
+            End Using
 
             drawLocation.Offset(0, 50)
-            .DrawString(bstxt, New Font(My.MySettings.Default.DefaultFont, 11), solidTextBrush, drawLocation)
+            Using textFont As New Font(My.MySettings.Default.DefaultFont, 11)
+                .DrawString(bstxt, textFont, solidTextBrush, drawLocation)
+            End Using
         End With
+        solidTitleTextBrush.Dispose()
+        solidTextBrush.Dispose()
+        ps.Dispose()
     End Sub
 
     Private Sub 提示通知信息_Load(sender As Object, e As EventArgs) Handles Me.Load

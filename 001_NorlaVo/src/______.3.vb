@@ -33,6 +33,8 @@ Public Class 新建信息模板
             .DrawLine(ps, New Point(0, 56), New Point(Me.Width, 56))
             .DrawLine(ps, New Point(0, Me.Height - 60), New Point(Me.Width, Me.Height - 60))
         End With
+        solidTitleTextBrush.Dispose()
+        ps.Dispose()
     End Sub
 
     ''' <summary>

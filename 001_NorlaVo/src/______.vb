@@ -48,11 +48,18 @@ Public Class 成功通知信息
             .DrawImage(My.Resources.u4974, New Rectangle(drawLocation.X, drawLocation.Y, 25, 25))
             ' Moving 30 to the right leaves 5 pixels between the icon edge and the title.
             drawLocation.Offset(30, 0)
-            .DrawString(bsname, New Font(My.MySettings.Default.DefaultFont, 11, FontStyle.Bold), solidTitleTextBrush, drawLocation)
+            Using titleFont As New Font(My.MySettings.Default.DefaultFont, 11, FontStyle.Bold)
+                .DrawString(bsname, titleFont, solidTitleTextBrush, drawLocation)
+            End Using
 
             drawLocation.Offset(0, 50)
-            .DrawString(bstxt, New Font(My.MySettings.Default.DefaultFont, 11), solidTextBrush, drawLocation)
+            Using textFont As New Font(My.MySettings.Default.DefaultFont, 11)
+                .DrawString(bstxt, textFont, solidTextBrush, drawLocation)
+            End Using
         End With
+        solidTitleTextBrush.Dispose()
+        solidTextBrush.Dispose()
+        ps.Dispose()
     End Sub
 
     Private Sub 成功通知信息_Load(sender As Object, e As EventArgs) Handles Me.Load

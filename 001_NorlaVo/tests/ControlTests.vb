@@ -1,10 +1,10 @@
 Public Class CheckBoxTests
     <Fact>
-    Public Sub ClickFlipsCheckAndRaisesEachEventOnceBeforeStoring()
+    Public Sub ClickFlipsCheckAndRaisesEachEventOnceAfterStoring()
         Using box As New BSCheckBoxX()
             Dim changes As Integer = 0
             Dim checkChanges As Integer = 0
-            Dim seen As Boolean = True
+            Dim seen As Boolean = False
             AddHandler box.BSChange, Sub() changes += 1
             AddHandler box.BSCheckChange, Sub()
                                               checkChanges += 1
@@ -14,7 +14,7 @@ Public Class CheckBoxTests
             Assert.True(box.BSCheck)
             Assert.Equal(1, changes)
             Assert.Equal(1, checkChanges)
-            Assert.False(seen)
+            Assert.True(seen)
         End Using
     End Sub
 
@@ -64,6 +64,15 @@ Public Class CodeTests
             Threading.Thread.Sleep(30)
             code.BSRandomCode()
             Assert.NotEqual(second, code.BS_RandomCode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheBorderIsDrawnOverTheBackground()
+        Using code As New BSCode()
+            Using bmp As Bitmap = Snapshot(code)
+                Assert.True(Near(bmp.GetPixel(0, 15), code.HeightLightBolorColor, 40))
+            End Using
         End Using
     End Sub
 
@@ -195,6 +204,24 @@ Public Class TopBarTests
             End Using
         End Using
     End Sub
+
+    <Fact>
+    Public Sub FadeBackGoesOnUntilEveryChannelIsBackWhenOneWasClampedAtZero()
+        Using bar As New BSTopBar()
+            bar.BSBackColor = Color.FromArgb(2, 230, 230)
+            Raise(bar, "OnMouseEnter", EventArgs.Empty)
+            Tick(bar, "jinru", 5)
+            Raise(bar, "OnMouseLeave", EventArgs.Empty)
+            ' Red is back at 2 after two ticks; green and blue need five.
+            Tick(bar, "likai", 2)
+            Assert.True(TimerOf(bar, "likai").Enabled)
+            Tick(bar, "likai", 3)
+            Assert.False(TimerOf(bar, "likai").Enabled)
+            Using bmp As Bitmap = Snapshot(bar)
+                Assert.Equal(Color.FromArgb(2, 230, 230).ToArgb(), bmp.GetPixel(200, 20).ToArgb())
+            End Using
+        End Using
+    End Sub
 End Class
 
 Public Class MyPanelTests
@@ -260,6 +287,22 @@ Public Class SpecialEffectsPanelTests
             Assert.Equal(2.0F, dots(0).x)
             Tick(panel, "Timer1", 1)
             Assert.Equal(221.0F, dots(0).weizhi.X)
+            Assert.Equal(-2.0F, dots(0).x)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADotLeftOutsideByAShrinkHeadsBackIn()
+        Using panel As New SpecialEffectsPanel()
+            panel.Size = New Size(200, 100)
+            panel.SpotNumber = 1
+            Dim dots As SpecialEffectsPanel.SpotList() = Spots(panel)
+            dots(0).weizhi = New PointF(190, 30)
+            dots(0).x = 2
+            dots(0).y = 0
+            panel.Size = New Size(100, 50)
+            Tick(panel, "Timer1", 3)
+            Assert.Equal(188.0F, dots(0).weizhi.X)
             Assert.Equal(-2.0F, dots(0).x)
         End Using
     End Sub

@@ -47,6 +47,16 @@ Public Class QueryTextBoxTests
     End Sub
 
     <Fact>
+    Public Sub AnIconSetBeforeLoadIsKept()
+        Using form As New Form(), query As New BSQueryTextBox(), icon As New Bitmap(16, 16)
+            query.BSIcoImage = icon
+            form.Controls.Add(query)
+            form.Show()
+            Assert.Same(icon, query.BSIcoImage)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HintHidesWhileFocusedOrFilledAndShowsWhenLeftEmpty()
         Using form As New Form(), query As New BSQueryTextBox()
             form.Controls.Add(query)
