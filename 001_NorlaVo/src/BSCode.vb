@@ -67,6 +67,7 @@ Partial Public Class BSCode
         End Get
         Set(ByVal value As Color)
             _HeightLightBolorColor = value
+            Invalidate()
         End Set
     End Property
     Private _HeightLightBolorColor As Color = Color.FromArgb(0, 125, 255)

@@ -128,6 +128,7 @@ Public Class BSImgAutoButton
         End Get
         Set(ByVal value As Color)
             _HeightLightBolorColor = value
+            Invalidate()
         End Set
     End Property 'HeightLightBolorColor
 

@@ -304,6 +304,7 @@ Public Class BSLabel
         End Get
         Set(ByVal value As Color)
             _HeightLightBolorColor = value
+            Invalidate()
         End Set
     End Property
 

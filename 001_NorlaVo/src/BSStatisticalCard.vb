@@ -603,11 +603,11 @@ Partial Public Class BSStatisticalCard
         If _BSIcoImage Is Nothing Then
         Else
             icosize = _BSIcoSize
-            ' The icon is right-aligned, leaving BSOffset.Width as the right margin. Its Y is
-            ' BSTextTopHight minus half the height difference, so it is centred on the title row.
+            ' The icon is right-aligned, leaving BSOffset.Width as the right margin. Its Y is the
+            ' title's top minus half the height difference, so it is centred on the title row.
             ' For example, a 16-high icon and a 17-high title give 20 - (16 - 17) / 2 = 20.5,
             ' which rounds to 20.
-            Dim ithispoint As Point = New Point(Me.Width - icosize.Width - _BSOffset.Width, BSTextTopHight - ((icosize.Height - w.Height) / 2))
+            Dim ithispoint As Point = New Point(Me.Width - icosize.Width - _BSOffset.Width, BSTextTopHight + _BSOffset.Height - ((icosize.Height - w.Height) / 2))
             g.DrawImage(_BSIcoImage, New Rectangle(ithispoint.X, ithispoint.Y, icosize.Width, icosize.Height))
         End If
         '绘制数值

@@ -122,7 +122,7 @@ Public Class SpecialEffectsPanel
     End Property
 
     Dim _Lianlineland As Integer = 1
-    <Category("图片设置")> <Browsable(True)> <DefaultValue(GetType(Integer), "0")> <Description("连线厚度.")> _
+    <Category("图片设置")> <Browsable(True)> <DefaultValue(GetType(Integer), "1")> <Description("连线厚度.")> _
     Public Property Lianlineland() As Integer
         Get
             Return _Lianlineland '获取值
@@ -138,14 +138,14 @@ Public Class SpecialEffectsPanel
 
 
     Dim _LianlineLong As Integer = 150
-    <Category("图片设置")> <Browsable(True)> <DefaultValue(GetType(Integer), "0")> <Description("连线有效长度.")> _
+    <Category("图片设置")> <Browsable(True)> <DefaultValue(GetType(Integer), "150")> <Description("连线有效长度.")> _
     Public Property LianlineLong() As Integer
         Get
             Return _LianlineLong '获取值
         End Get
         Set(ByVal value As Integer) '设置值
             If _LianlineLong <> value Then
-                If _LianlineLong = 0 Then _LianlineLong = 1
+                If value = 0 Then value = 1
                 Invalidate()
             End If
             _LianlineLong = value
@@ -240,7 +240,7 @@ Public Class SpecialEffectsPanel
     End Property
 
     Dim _imgsize As Size = New Size(50, 50)
-    <Category("图片设置")> <Browsable(True)> <DefaultValue(GetType(Size), "120,45")> <Description("图片大小.")> _
+    <Category("图片设置")> <Browsable(True)> <DefaultValue(GetType(Size), "50,50")> <Description("图片大小.")> _
     Public Property ImgSize() As Size
         Get
             Return _imgsize '获取值
@@ -489,7 +489,7 @@ Public Class SpecialEffectsPanel
         If LicenseManager.UsageMode = LicenseUsageMode.Designtime Then
             isDesigning = True
         Else
-            If Process.GetCurrentProcess().ProcessName = "" Then
+            If Process.GetCurrentProcess().ProcessName = "devenv" Then
                 isDesigning = True
             End If
         End If

@@ -6,6 +6,6 @@ Friend Structure NCCALCSIZE_PARAMS
     Public rectProposed As RECT
     Public rectBeforeMove As RECT
     Public rectClientBeforeMove As RECT
-    Public lpPos As WINDOWPOS
+    Public lpPos As IntPtr
 End Structure
 End Namespace
