@@ -51,7 +51,7 @@ Public Class BSCheckBoxX
     Dim _radian As Integer = 13
 
 
-    <Browsable(True), Category("文本设置"), Description("外框颜色."), DefaultValue(GetType(Color), "255,255,255,255")> _
+    <Browsable(True), Category("文本设置"), Description("外框颜色."), DefaultValue(GetType(Color), "255,192,192,192")> _
     Public Property LineColor() As Color
         Get
             Return _linecolor

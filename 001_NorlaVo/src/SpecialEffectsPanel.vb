@@ -48,7 +48,7 @@ Public Class SpecialEffectsPanel
     ''' initializer.
     ''' </summary>
     Dim _backcolor As Color = Color.FromArgb(255, 255, 255, 255)
-    <Description("背景颜色.")> <Browsable(True)> <DefaultValue(GetType(Color), "255,255,255,255")> <Category("图片设置")> _
+    <Description("背景颜色.")> <Browsable(True)> <DefaultValue(GetType(Color), "Transparent")> <Category("图片设置")> _
     Public Overloads Property BackColor() As Color
         Get
             Return _backcolor '获取值
@@ -210,7 +210,7 @@ Public Class SpecialEffectsPanel
         End Set
     End Property
     Dim _BackgroundImageLayout As ImageLayout = ImageLayout.Center
-    <Category("图片设置")> <Browsable(True)> <Description("图像布局")> _
+    <Category("图片设置")> <Browsable(True)> <DefaultValue(GetType(ImageLayout), "Center")> <Description("图像布局")> _
     Public Overloads Property BackgroundImageLayout() As ImageLayout
         Get
 
