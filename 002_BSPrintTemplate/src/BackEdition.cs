@@ -43,7 +43,7 @@ namespace BSPrintTemplate
         private Size _size;
         [Category("BS")]
         [Browsable(true), Description("底版的大小.")]
-        [DefaultValue(typeof(Size), "200,350")]
+        [DefaultValue(typeof(Size), "0,0")]
         public Size Size
         {
             set

@@ -68,7 +68,7 @@ namespace BSPrintTemplate
         private Size _size;
         [Category("图片设置")]
         [Browsable(true), Description("大小.")]
-        [DefaultValue(typeof(Size), "120,45")]
+        [DefaultValue(typeof(Size), "0,0")]
         public Size Size
         {
             set
@@ -303,7 +303,7 @@ namespace BSPrintTemplate
         /// </summary>
         [Category("图片设置")]
         [Browsable(true), Description("图片大小.")]
-        [DefaultValue(typeof(Size), "120,45")]
+        [DefaultValue(typeof(Size), "50,50")]
         public Size ImgSize
         {
             set

@@ -72,7 +72,7 @@ namespace BSPrintTemplate
         private Size _size;
         [Category("条码设置")]
         [Browsable(true), Description("大小.")]
-        [DefaultValue(typeof(Size), "120,45")]
+        [DefaultValue(typeof(Size), "0,0")]
         public Size Size
         {
             set
@@ -273,7 +273,7 @@ namespace BSPrintTemplate
         /// </summary>
         [Category("条码设置")]
         [Browsable(true), Description("固定文本.")]
-        [DefaultValue(typeof(string), "输入文本")]
+        [DefaultValue(typeof(string), "123456ABC")]
         public string Txt
         {
             set
