@@ -382,11 +382,11 @@ Partial Public Class BSQueryTextBox
             ' KeyDown repeats while Enter is held, so this flag lets only the first KeyDown raise
             ' the query. KeyUp, or losing focus, clears it, giving one query per press.
             If queryonfoo = False Then
+                queryonfoo = True
                 ' Here sender is TextEdit1 and e is a KeyEventArgs. From the button, sender is
                 ' Panel3 and e is a MouseEventArgs. Handlers must not assume either type.
                 RaiseEvent BSQuery_MouseClick(sender, e)
             End If
-            queryonfoo = True
         End If
     End Sub
 

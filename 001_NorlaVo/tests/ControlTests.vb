@@ -275,7 +275,7 @@ Public Class SpecialEffectsPanelTests
     End Sub
 
     <Fact>
-    Public Sub ADotTurnsOnlyOncePengZhuangOffPastAnEdge()
+    Public Sub ADotTurnsOnlyOncePengZhuangOffPastAnEdgeEvenAfterAShrink()
         Using panel As New SpecialEffectsPanel()
             panel.Size = New Size(200, 100)
             panel.SpotNumber = 1
@@ -288,18 +288,9 @@ Public Class SpecialEffectsPanelTests
             Tick(panel, "Timer1", 1)
             Assert.Equal(221.0F, dots(0).weizhi.X)
             Assert.Equal(-2.0F, dots(0).x)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ADotLeftOutsideByAShrinkHeadsBackIn()
-        Using panel As New SpecialEffectsPanel()
-            panel.Size = New Size(200, 100)
-            panel.SpotNumber = 1
-            Dim dots As SpecialEffectsPanel.SpotList() = Spots(panel)
+            ' A shrink leaves the dot far outside: it heads back in rather than turning each tick.
             dots(0).weizhi = New PointF(190, 30)
             dots(0).x = 2
-            dots(0).y = 0
             panel.Size = New Size(100, 50)
             Tick(panel, "Timer1", 3)
             Assert.Equal(188.0F, dots(0).weizhi.X)
