@@ -184,7 +184,7 @@ End Class
 
 Public Class TopBarTests
     <Fact>
-    Public Sub PointerDarkensByColorDepthAndLeavingBringsBackTheBackground()
+    Public Sub PointerDarkensByColorDepthAndLeavingBringsBackEveryChannel()
         Using bar As New BSTopBar()
             bar.BSBackColor = Color.FromArgb(230, 230, 230)
             Raise(bar, "OnMouseEnter", EventArgs.Empty)
@@ -202,12 +202,7 @@ Public Class TopBarTests
             Using bmp As Bitmap = Snapshot(bar)
                 Assert.Equal(Color.FromArgb(230, 230, 230).ToArgb(), bmp.GetPixel(200, 20).ToArgb())
             End Using
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub FadeBackGoesOnUntilEveryChannelIsBackWhenOneWasClampedAtZero()
-        Using bar As New BSTopBar()
+            ' A channel clamped at 0 comes back first; the fade goes on until every channel is back.
             bar.BSBackColor = Color.FromArgb(2, 230, 230)
             Raise(bar, "OnMouseEnter", EventArgs.Empty)
             Tick(bar, "jinru", 5)
