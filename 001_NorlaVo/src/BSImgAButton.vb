@@ -60,7 +60,7 @@ Public Class BSImgAButton
         End Set
     End Property
 
-    Private Sub PngButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub BSImgAButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         Me.BackgroundImage = CBtnanxia
         ' Stores the control's top-left corner in screen coordinates at press time. For
         ' example, cursor at screen (500,300) with e at (10,5) gives (490,295); quyunei uses
@@ -69,15 +69,15 @@ Public Class BSImgAButton
         chazhi.Y = Cursor.Position.Y - e.Y
     End Sub
 
-    Private Sub PngButton_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
+    Private Sub BSImgAButton_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
         Me.BackgroundImage = CBtnjinru
     End Sub
 
-    Private Sub PngButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
+    Private Sub BSImgAButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
         Me.BackgroundImage = CBtnzhengchang
     End Sub
 
-    Private Sub PngButton_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub BSImgAButton_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If quyunei() Then
             Me.BackgroundImage = CBtnjinru
         End If

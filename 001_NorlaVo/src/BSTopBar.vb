@@ -192,25 +192,25 @@ Public Class BSTopBar
     Dim _BSFrameRight As Boolean = True
     Dim _BSIcoImage As Bitmap
     Dim _BSIcoSize As Size = New Size(16, 16)
-    Private Sub BSNavigationButton_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
+    Private Sub BSTopBar_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
         ' Turning the opposite timer off keeps the two fades from fighting over the working
         ' colour.
         Me.jinru.Enabled = True
         Me.likai.Enabled = False
     End Sub
-    Private Sub BSNavigationButton_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles Me.MouseLeave
+    Private Sub BSTopBar_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles Me.MouseLeave
         Me.jinru.Enabled = False
         Me.likai.Enabled = True
     End Sub
-    Private Sub BSNavigationButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub BSTopBar_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         Me.MouseIsDown = True
         Me.Refresh()
     End Sub
-    Private Sub BSNavigationButton_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub BSTopBar_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         Me.MouseIsDown = False
         Me.Refresh()
     End Sub
-    Private Sub BSNavigationButton_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub BSTopBar_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         '效果部分
         Dim BackGroundRectangleInner As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
         ' Both ends of the gradient use the working colour, so the fill is one uniform colour.

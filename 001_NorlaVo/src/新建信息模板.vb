@@ -10,7 +10,7 @@ Public Class 新建信息模板
 
     End Sub
 
-    Private Sub 新建信息_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub 新建信息模板_Load(sender As Object, e As EventArgs) Handles Me.Load
 
 
     End Sub
@@ -18,7 +18,7 @@ Public Class 新建信息模板
     ''' The title comes from Me.Text in the form Font. The lines sit at y=56 under the title and 60
     ''' pixels above Me.Height, over the button row.
     ''' </summary>
-    Private Sub 新建信息_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
+    Private Sub 新建信息模板_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
         Dim solidTitleTextBrush As SolidBrush = New SolidBrush(Color.FromArgb(120, 120, 120))
         Dim drawLocation As PointF = New PointF(15, 15)
         Dim ps As New Pen(Color.FromArgb(232, 232, 232), 1)
