@@ -126,12 +126,12 @@ Partial Public Class BSCode
         Dim allChar As String = "0,1,2,3,4,5,6,7,8,9,A,B,C,D,E,F,G,H,I,J,K,L,M,N,P,Q,R,S,T,U,V,W,X,Y,Z"
         Dim allCharArray As String() = allChar.Split(","c)
         Dim randomCode As String = ""
-        Dim temp As Integer = -1
+        Dim lastIndex As Integer = -1
         Dim rand As Random = New Random()
 
         For i As Integer = 0 To CodeCount - 1
             Dim t As Integer
-            If temp <> -1 Then
+            If lastIndex <> -1 Then
                 ' Each character after the first uses a new Random seeded from the clock; the
                 ' modulo keeps Ticks within Integer range so CInt cannot overflow.
                 Dim Tick As Integer = CInt(DateTime.Now.Ticks Mod 2147483647)
@@ -147,11 +147,11 @@ Partial Public Class BSCode
             ' A repeat of the previous character rolls back and retries this position, so adjacent
             ' characters always differ; while the clock tick is unchanged the same seed repeats,
             ' and the loop retries until it moves.
-            If temp = t Then
+            If lastIndex = t Then
                 i -= 1
                 randomCode = Strings.Left(randomCode, i)
             End If
-            temp = t
+            lastIndex = t
             randomCode += allCharArray(t)
         Next
 
@@ -163,23 +163,23 @@ Partial Public Class BSCode
         Dim iwidth As Integer = checkCode.Length * 14
         Dim image = New Bitmap(iwidth, 21)
         Dim codeFont = New Font("Arial", 10.0F)
-        Dim bgBrush = New SolidBrush(Color.Black)
-        Dim frBrush = New SolidBrush(Color.FromArgb(166, 8, 8))
+        Dim letterBrush = New SolidBrush(Color.Black)
+        Dim digitBrush = New SolidBrush(Color.FromArgb(166, 8, 8))
 
-        Dim codeArry As Char() = checkCode.ToCharArray()
-        For i As Integer = 0 To codeArry.Length - 1
-            If codeArry(i) >= "0"c AndAlso codeArry(i) <= "9"c Then
+        Dim codeChars As Char() = checkCode.ToCharArray()
+        For i As Integer = 0 To codeChars.Length - 1
+            If codeChars(i) >= "0"c AndAlso codeChars(i) <= "9"c Then
                 ' Digits are drawn in dark red and letters in black, 12 px apart from x=3. With 4
                 ' characters on the default 60x30 panel they start at x 3, 15, 27 and 39, at y 7.
-                g.DrawString(codeArry(i).ToString(), codeFont, frBrush, 3 + i * 12, Me.Height / 2 - 8)
+                g.DrawString(codeChars(i).ToString(), codeFont, digitBrush, 3 + i * 12, Me.Height / 2 - 8)
             Else
-                g.DrawString(codeArry(i).ToString(), codeFont, bgBrush, 3 + i * 12, Me.Height / 2 - 8)
+                g.DrawString(codeChars(i).ToString(), codeFont, letterBrush, 3 + i * 12, Me.Height / 2 - 8)
             End If
         Next
         image.Dispose()
         codeFont.Dispose()
-        bgBrush.Dispose()
-        frBrush.Dispose()
+        letterBrush.Dispose()
+        digitBrush.Dispose()
     End Sub
 
 End Class

@@ -7,9 +7,9 @@ Public Class BSHardWare
     ''' Caches the identifier for the life of the process, so once any branch sets it every later
     ''' call returns the same value without touching WMI or the registry.
     ''' </summary>
-    Private Shared Mystr As String = ""
+    Private Shared cachedId As String = ""
     Public Shared Function GetNetWork() As String
-        If Mystr <> "" Then Return Mystr
+        If cachedId <> "" Then Return cachedId
         Try
             Dim sql As New ManagementObjectSearcher("select      *      from      Win32_NetworkAdapterConfiguration")
             Dim result As ManagementObject
@@ -22,9 +22,9 @@ Public Class BSHardWare
                 If CBool(result("IPEnabled")) Then
                     intI = intI + 1
                     ' An empty MAC and this one fixed value are both rejected.
-                    If DP(result("MACAddress")) <> "" And DP(result("MACAddress")) <> "4D-69-63-72-6F-73-6F-66-74-20-50-72-6F-78-79-20-4D-61-63-20-41-64-64-72-65-73-73" Then
-                        Mystr = DP(result("MACAddress"))
-                        Return Mystr
+                    If PropertyText(result("MACAddress")) <> "" And PropertyText(result("MACAddress")) <> "4D-69-63-72-6F-73-6F-66-74-20-50-72-6F-78-79-20-4D-61-63-20-41-64-64-72-65-73-73" Then
+                        cachedId = PropertyText(result("MACAddress"))
+                        Return cachedId
                     End If
                 End If
             Next
@@ -39,33 +39,33 @@ Public Class BSHardWare
         Try
             If GetId() <> "" Then
 
-                Mystr = GetId()
-                Return Mystr
+                cachedId = GetId()
+                Return cachedId
             Else
                 Dim ra As New Random
                 ' Eight digits followed by five, e.g. 12345678 and 54321 give "1234567854321"; the
                 ' upper bounds are exclusive.
                 SetId(ra.Next(10000000, 99999999).ToString & ra.Next(10000, 99999).ToString)
                 ' Reads back from the registry so the cached value matches what was stored.
-                Mystr = GetId()
-                Return Mystr
+                cachedId = GetId()
+                Return cachedId
             End If
         Catch ex As Exception
             GoTo L1
         End Try
-        Return Mystr
+        Return cachedId
 L1:
         ' Used only when the registry cannot be read or written; this value is not saved, so a new
         ' run gets a different one.
         Dim rr As New Random
-        Mystr = rr.Next(10000000, 99999999).ToString
-        Return Mystr
+        cachedId = rr.Next(10000000, 99999999).ToString
+        Return cachedId
     End Function
     ''' <summary>
     ''' WMI returns a String array for some properties; its elements are joined. Nothing, or any
     ''' conversion error, yields "".
     ''' </summary>
-    Private Shared Function DP(ByVal Value) As String
+    Private Shared Function PropertyText(ByVal Value) As String
         Dim s As String = ""
         Try
             Select Case VarType(Value)
@@ -86,24 +86,24 @@ L1:
         Return ""
     End Function
     Private Shared Function GetId() As String
-        Dim myt As String = ""
-        Dim myreg As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser
-        Dim myzc As String = "Software\SampleVendor\Client"
-        Dim reg As Microsoft.Win32.RegistryKey = myreg.OpenSubKey(myzc, True)
+        Dim id As String = ""
+        Dim currentUser As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser
+        Dim keyPath As String = "Software\SampleVendor\Client"
+        Dim reg As Microsoft.Win32.RegistryKey = currentUser.OpenSubKey(keyPath, True)
         ' Reading also creates the key when it is absent, which needs write access to HKCU.
-        If reg Is Nothing Then reg = myreg.CreateSubKey(myzc)
+        If reg Is Nothing Then reg = currentUser.CreateSubKey(keyPath)
         If reg.GetValue("Id") Is Nothing Then
-            myt = ""
+            id = ""
         Else
-            myt = reg.GetValue("Id")
+            id = reg.GetValue("Id")
         End If
-        Return myt
+        Return id
     End Function
     Private Shared Sub SetId(ByVal PassId As String)
-        Dim myreg As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser
-        Dim myzc As String = "Software\SampleVendor\Client"
-        Dim reg As Microsoft.Win32.RegistryKey = myreg.OpenSubKey(myzc, True)
-        If reg Is Nothing Then reg = myreg.CreateSubKey(myzc)
+        Dim currentUser As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser
+        Dim keyPath As String = "Software\SampleVendor\Client"
+        Dim reg As Microsoft.Win32.RegistryKey = currentUser.OpenSubKey(keyPath, True)
+        If reg Is Nothing Then reg = currentUser.CreateSubKey(keyPath)
         If reg.GetValue("Id") Is Nothing Then
             reg.SetValue("Id", PassId)
         Else

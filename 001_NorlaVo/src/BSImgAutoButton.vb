@@ -185,12 +185,12 @@ Public Class BSImgAutoButton
         ' 16-pixel icon and offset 0 gives x = 50 - 8 = 42.
         Dim xianshi As Point = New Point(CInt(Me.Width / 2 - _BSIcoSizeLeft.Width / 2 + _Offset.X), CInt(Me.Height / 2 - _BSIcoSizeLeft.Height / 2 + _Offset.Y)) '左右图片坐标
         If Not _BSIcoImageLeft Is Nothing Then '初始状态图片
-            Dim Bm As New ImageAttributes
+            Dim opacityAttributes As New ImageAttributes
             ' Matrix33 scales each pixel's alpha, so an opacity of 0.8 draws the icon at 80% of
             ' its own transparency.
-            Bm.SetColorMatrix(New ColorMatrix() With {.Matrix33 = CSng(_BSpacity)})
-            g.DrawImage(_BSIcoImageLeft, New Rectangle(xianshi.X, xianshi.Y, _BSIcoSizeLeft.Width, _BSIcoSizeLeft.Height), 0, 0, _BSIcoImageLeft.Width, _BSIcoImageLeft.Height, GraphicsUnit.Pixel, Bm)
-            Bm.Dispose()
+            opacityAttributes.SetColorMatrix(New ColorMatrix() With {.Matrix33 = CSng(_BSpacity)})
+            g.DrawImage(_BSIcoImageLeft, New Rectangle(xianshi.X, xianshi.Y, _BSIcoSizeLeft.Width, _BSIcoSizeLeft.Height), 0, 0, _BSIcoImageLeft.Width, _BSIcoImageLeft.Height, GraphicsUnit.Pixel, opacityAttributes)
+            opacityAttributes.Dispose()
         End If
     End Sub
 

@@ -20,7 +20,7 @@ Partial Public Class BSQueryTextBox
     Private _BSButtonTextfont As Font = New Font("微软雅黑", 9.0F)
     Private _BSButtonTextLeft As Integer = 10
     Private _BSRadius As Integer = 16
-    Private BcakH As Boolean = False
+    Private ButtonHover As Boolean = False
     Private ButtonDown As Boolean = False
     '自定义事件-----------------------------------------------------------------------------------------
     Public Event BSQuery_MouseClick As EventHandler
@@ -240,8 +240,8 @@ Partial Public Class BSQueryTextBox
         e.Graphics.CompositingQuality = CompositingQuality.HighQuality
 
         Dim Pen As New Pen(BSBorderColor)
-        Dim bush As SolidBrush
-        Dim bottombrsh As New SolidBrush(BSBackColor)
+        Dim ButtonBrush As SolidBrush
+        Dim BackBrush As New SolidBrush(BSBackColor)
 
         ' Width and height are reduced by 1 so the one-pixel pen border stays inside the client
         ' area.
@@ -250,18 +250,18 @@ Partial Public Class BSQueryTextBox
         ' BSButtonWidth sets both.
         Dim Btn_Rect_right As New Rectangle(Me.Width - BSButtonWidth, 0, BSButtonWidth - 1, Me.Height - 1)
         Dim Path As GraphicsPath = GetGraphicPath(Rect, BSRadius)
-        e.Graphics.FillPath(bottombrsh, Path)
+        e.Graphics.FillPath(BackBrush, Path)
         e.Graphics.DrawPath(Pen, Path)
 
         Dim Path_left As GraphicsPath = GetGraphicPath_left(Btn_Rect_right, BSRadius)
-        If (BcakH) Then
+        If (ButtonHover) Then
             ' Alpha 235 lets the painted background show through slightly, so the button looks
             ' lighter while hovered.
-            bush = New SolidBrush(Color.FromArgb(235, BSBorderColor))
+            ButtonBrush = New SolidBrush(Color.FromArgb(235, BSBorderColor))
         Else
-            bush = New SolidBrush(BSBorderColor)
+            ButtonBrush = New SolidBrush(BSBorderColor)
         End If
-        e.Graphics.FillPath(bush, Path_left)
+        e.Graphics.FillPath(ButtonBrush, Path_left)
 
 
         If ButtonDown Then
@@ -286,22 +286,22 @@ Partial Public Class BSQueryTextBox
         End Try
 
         Dim Brush As New SolidBrush(BSButtonTextColor)
-        Dim GrsF As New StringFormat()
+        Dim CaptionFormat As New StringFormat()
 
-        GrsF.Alignment = StringAlignment.Near
-        GrsF.LineAlignment = StringAlignment.Center
+        CaptionFormat.Alignment = StringAlignment.Near
+        CaptionFormat.LineAlignment = StringAlignment.Center
         ' The caption starts right where the icon ends. For example, with Width 240, button 80,
         ' left 10 and a 16 px icon, the icon is drawn at x=170 and the text at x=186.
         Btn_Rect_right.X = Btn_Rect_right.X + w + BSButtonTextLeft
 
-        e.Graphics.DrawString(BSButtonText, BSButtonTextfont, Brush, Btn_Rect_right, GrsF)
+        e.Graphics.DrawString(BSButtonText, BSButtonTextfont, Brush, Btn_Rect_right, CaptionFormat)
         Pen.Dispose()
-        bush.Dispose()
-        bottombrsh.Dispose()
+        ButtonBrush.Dispose()
+        BackBrush.Dispose()
         Path.Dispose()
         Path_left.Dispose()
         Brush.Dispose()
-        GrsF.Dispose()
+        CaptionFormat.Dispose()
 
     End Sub
 
@@ -311,12 +311,12 @@ Partial Public Class BSQueryTextBox
     End Sub
 
     Private Sub Panel3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.MouseEnter
-        BcakH = True
+        ButtonHover = True
         Me.Refresh()
     End Sub
 
     Private Sub Panel3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.MouseLeave
-        BcakH = False
+        ButtonHover = False
         Me.Refresh()
     End Sub
 

@@ -538,18 +538,18 @@ Partial Public Class BSStatisticalCard
         ' The lower pair starts 10 pixels below the divider. The Single sizes from GetTXTSize are
         ' converted to Integer by rounding, so the box can differ from the measured text by a
         ' fraction of a pixel.
-        Dim rally As New Rectangle(BSOffset.Width, Height - BSLineHight - BSOffset.Height + 10, w.Width, w.Height)
-        Dim flaga As New StringFormat
+        Dim textRect As New Rectangle(BSOffset.Width, Height - BSLineHight - BSOffset.Height + 10, w.Width, w.Height)
+        Dim textFormat As New StringFormat
         ' The box is sized to the measured text, so centring in both directions leaves the text
         ' effectively anchored at the box's top-left corner.
-        flaga.Alignment = StringAlignment.Center
-        flaga.LineAlignment = StringAlignment.Center
+        textFormat.Alignment = StringAlignment.Center
+        textFormat.LineAlignment = StringAlignment.Center
         Dim br As New SolidBrush(_TextColorBottom)
-        g.DrawString(_TextBottomStr, _TextFontBottom, br, rally, flaga)
+        g.DrawString(_TextBottomStr, _TextFontBottom, br, textRect, textFormat)
         Dim w2 As SizeF = GetTXTSize(_TextBottomValue, _TextFontBottom)
         ' The value is drawn 5 pixels to the right of its label's measured width.
-        rally = New Rectangle(BSOffset.Width + w.Width + 5, Height - BSLineHight - BSOffset.Height + 10, w2.Width, w2.Height)
-        g.DrawString(_TextBottomValue, _TextFontBottom, br, rally, flaga)
+        textRect = New Rectangle(BSOffset.Width + w.Width + 5, Height - BSLineHight - BSOffset.Height + 10, w2.Width, w2.Height)
+        g.DrawString(_TextBottomValue, _TextFontBottom, br, textRect, textFormat)
 
 
         '绘制右侧第一组
@@ -557,23 +557,23 @@ Partial Public Class BSStatisticalCard
         ' The upper pairs are placed so that their boxes end 10 pixels above the divider. Each
         ' label and value uses its own height, so both bottoms line up even when their heights
         ' differ.
-        rally = New Rectangle(BSOffset.Width, Height - BSLineHight - BSOffset.Height - w.Height - 10, w.Width, w.Height)
+        textRect = New Rectangle(BSOffset.Width, Height - BSLineHight - BSOffset.Height - w.Height - 10, w.Width, w.Height)
         br.Dispose()
         br = New SolidBrush(_TextColorBottomtop1)
-        g.DrawString(_TextBottomStrtop1, _TextFontBottomtop1, br, rally, flaga)
+        g.DrawString(_TextBottomStrtop1, _TextFontBottomtop1, br, textRect, textFormat)
         w2 = GetTXTSize(_TextBottomValuetop1, _TextFontBottomtop1)
-        rally = New Rectangle(BSOffset.Width + w.Width + 5, Height - BSLineHight - BSOffset.Height - w2.Height - 10, w2.Width, w2.Height)
-        g.DrawString(_TextBottomValuetop1, _TextFontBottomtop1, br, rally, flaga)
+        textRect = New Rectangle(BSOffset.Width + w.Width + 5, Height - BSLineHight - BSOffset.Height - w2.Height - 10, w2.Width, w2.Height)
+        g.DrawString(_TextBottomValuetop1, _TextFontBottomtop1, br, textRect, textFormat)
         '绘制右侧第二组
         Dim TopOffset As Integer = w.Width + w2.Width + 10
         w = GetTXTSize(_TextBottomStrtop2, _TextFontBottomtop2)
-        rally = New Rectangle(BSOffset.Width + TopOffset, Height - BSLineHight - BSOffset.Height - w.Height - 10, w.Width, w.Height)
+        textRect = New Rectangle(BSOffset.Width + TopOffset, Height - BSLineHight - BSOffset.Height - w.Height - 10, w.Width, w.Height)
         br.Dispose()
         br = New SolidBrush(_TextColorBottomtop2)
-        g.DrawString(_TextBottomStrtop2, _TextFontBottomtop2, br, rally, flaga)
+        g.DrawString(_TextBottomStrtop2, _TextFontBottomtop2, br, textRect, textFormat)
         w2 = GetTXTSize(_TextBottomValuetop2, _TextFontBottomtop2)
-        rally = New Rectangle(BSOffset.Width + TopOffset + w.Width + 5, Height - BSLineHight - BSOffset.Height - w2.Height - 10, w2.Width, w2.Height)
-        g.DrawString(_TextBottomValuetop2, _TextFontBottomtop2, br, rally, flaga)
+        textRect = New Rectangle(BSOffset.Width + TopOffset + w.Width + 5, Height - BSLineHight - BSOffset.Height - w2.Height - 10, w2.Width, w2.Height)
+        g.DrawString(_TextBottomValuetop2, _TextFontBottomtop2, br, textRect, textFormat)
         '绘制箭头
         If _jiantouonfoo = True Then
             ' When this flag is True the rising arrow is drawn, otherwise the falling arrow. The
@@ -592,10 +592,10 @@ Partial Public Class BSStatisticalCard
         '绘制标题
         w = GetTXTSize(_TextTopStr, _TextFontTop)
         ' The title's top edge is BSTextTopHight + BSOffset.Height from the top of the control.
-        rally = New Rectangle(BSOffset.Width, BSTextTopHight + BSOffset.Height, w.Width, w.Height)
+        textRect = New Rectangle(BSOffset.Width, BSTextTopHight + BSOffset.Height, w.Width, w.Height)
         br.Dispose()
         br = New SolidBrush(_TextColorTop)
-        g.DrawString(_TextTopStr, _TextFontTop, br, rally, flaga)
+        g.DrawString(_TextTopStr, _TextFontTop, br, textRect, textFormat)
         '绘制图标
         Dim icosize As Size = New Size(0, 0)
         ' Both the icon block and the value row below read w as the title's measured size. This
@@ -607,8 +607,8 @@ Partial Public Class BSStatisticalCard
             ' title's top minus half the height difference, so it is centred on the title row.
             ' For example, a 16-high icon and a 17-high title give 20 - (16 - 17) / 2 = 20.5,
             ' which rounds to 20.
-            Dim ithispoint As Point = New Point(Me.Width - icosize.Width - _BSOffset.Width, BSTextTopHight + _BSOffset.Height - ((icosize.Height - w.Height) / 2))
-            g.DrawImage(_BSIcoImage, New Rectangle(ithispoint.X, ithispoint.Y, icosize.Width, icosize.Height))
+            Dim iconLocation As Point = New Point(Me.Width - icosize.Width - _BSOffset.Width, BSTextTopHight + _BSOffset.Height - ((icosize.Height - w.Height) / 2))
+            g.DrawImage(_BSIcoImage, New Rectangle(iconLocation.X, iconLocation.Y, icosize.Width, icosize.Height))
         End If
         '绘制数值
       
@@ -616,12 +616,12 @@ Partial Public Class BSStatisticalCard
         ' TopOffset has just been reused as the title height plus 10, so the headline number sits
         ' 10 pixels below the title.
         w = GetTXTSize(_TextTopStrNumber, _TextFontTopNumber)
-        rally = New Rectangle(BSOffset.Width, BSTextTopHight + BSOffset.Height + TopOffset, w.Width, w.Height)
+        textRect = New Rectangle(BSOffset.Width, BSTextTopHight + BSOffset.Height + TopOffset, w.Width, w.Height)
         br.Dispose()
         br = New SolidBrush(_TextColorTopNumber)
-        g.DrawString(_TextTopStrNumber, _TextFontTopNumber, br, rally, flaga)
+        g.DrawString(_TextTopStrNumber, _TextFontTopNumber, br, textRect, textFormat)
         br.Dispose()
-        flaga.Dispose()
+        textFormat.Dispose()
         pen.Dispose()
     End Sub
 

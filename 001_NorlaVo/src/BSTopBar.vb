@@ -184,7 +184,7 @@ Public Class BSTopBar
     ''' <summary>
     ''' Amount added to or taken from each channel on every timer tick.
     ''' </summary>
-    Dim BSColorLong As Integer = 1
+    Dim BSColorStep As Integer = 1
     Dim _BSSegmentingLineColor As Color = Color.FromArgb(220, 220, 220)
     Dim _BSFrameTop As Boolean = True
     Dim _BSFrameButton As Boolean = True
@@ -248,55 +248,55 @@ Public Class BSTopBar
             ' The last drawable pixel is at Width - 1 or Height - 1. Using Width or Height would
             ' draw outside the control.
             Dim EndPoint As Point = New Point(Me.Width - 1, 0)
-            Dim TopBorder As Pen = New Pen(Me.BSSegmentingLineColor, 1)
+            Dim BorderPen As Pen = New Pen(Me.BSSegmentingLineColor, 1)
 
-            e.Graphics.DrawLine(TopBorder, StartPoint, EndPoint)
-            TopBorder.Dispose()
+            e.Graphics.DrawLine(BorderPen, StartPoint, EndPoint)
+            BorderPen.Dispose()
         End If
 
         If Me.BSFrameButton Then
             Dim StartPoint As Point = New Point(0, Me.Height - 1)
             Dim EndPoint As Point = New Point(Me.Width - 1, Me.Height - 1)
-            Dim TopBorder As Pen = New Pen(Me.BSSegmentingLineColor, 1)
+            Dim BorderPen As Pen = New Pen(Me.BSSegmentingLineColor, 1)
 
-            e.Graphics.DrawLine(TopBorder, StartPoint, EndPoint)
-            TopBorder.Dispose()
+            e.Graphics.DrawLine(BorderPen, StartPoint, EndPoint)
+            BorderPen.Dispose()
         End If
 
         If Me.BSFrameLeft Then
             Dim StartPoint As Point = New Point(0, 0)
             Dim EndPoint As Point = New Point(0, Me.Height - 1)
-            Dim TopBorder As Pen = New Pen(Me.BSSegmentingLineColor, 1)
+            Dim BorderPen As Pen = New Pen(Me.BSSegmentingLineColor, 1)
 
-            e.Graphics.DrawLine(TopBorder, StartPoint, EndPoint)
-            TopBorder.Dispose()
+            e.Graphics.DrawLine(BorderPen, StartPoint, EndPoint)
+            BorderPen.Dispose()
         End If
 
 
         If Me.BSFrameRight Then
             Dim StartPoint As Point = New Point(Me.Width - 1, 0)
             Dim EndPoint As Point = New Point(Me.Width - 1, Me.Height - 1)
-            Dim TopBorder As Pen = New Pen(Me.BSSegmentingLineColor, 1)
+            Dim BorderPen As Pen = New Pen(Me.BSSegmentingLineColor, 1)
 
-            e.Graphics.DrawLine(TopBorder, StartPoint, EndPoint)
-            TopBorder.Dispose()
+            e.Graphics.DrawLine(BorderPen, StartPoint, EndPoint)
+            BorderPen.Dispose()
         End If
 
     End Sub
 
     Private Sub jinru_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles jinru.Tick
         ' Each channel is clamped at 0 so Color.FromArgb in Paint never gets a negative value.
-        Me.BSColorR = Me.BSColorR - Me.BSColorLong
+        Me.BSColorR = Me.BSColorR - Me.BSColorStep
         If Me.BSColorR < 0 Then
             Me.BSColorR = 0
         End If
 
-        Me.BSColorG = Me.BSColorG - Me.BSColorLong
+        Me.BSColorG = Me.BSColorG - Me.BSColorStep
         If Me.BSColorG < 0 Then
             Me.BSColorG = 0
         End If
 
-        Me.BSColorB = Me.BSColorB - Me.BSColorLong
+        Me.BSColorB = Me.BSColorB - Me.BSColorStep
         If Me.BSColorB < 0 Then
             Me.BSColorB = 0
         End If
@@ -316,18 +316,18 @@ Public Class BSTopBar
     End Sub
 
     Private Sub likai_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles likai.Tick
-        Me.BSColorR = Me.BSColorR + Me.BSColorLong
+        Me.BSColorR = Me.BSColorR + Me.BSColorStep
         ' Clamps each channel at the background value so the fade never overshoots it.
         If Me.BSColorR > Me.BSBackColor.R Then
             Me.BSColorR = Me.BSBackColor.R
         End If
 
-        Me.BSColorG = Me.BSColorG + Me.BSColorLong
+        Me.BSColorG = Me.BSColorG + Me.BSColorStep
         If Me.BSColorG > Me.BSBackColor.G Then
             Me.BSColorG = Me.BSBackColor.G
         End If
 
-        Me.BSColorB = Me.BSColorB + Me.BSColorLong
+        Me.BSColorB = Me.BSColorB + Me.BSColorStep
         If Me.BSColorB > Me.BSBackColor.B Then
             Me.BSColorB = Me.BSBackColor.B
         End If

@@ -6,7 +6,7 @@ Public Class HardWareTests
     Private Const KeyPath As String = "Software\SampleVendor\Client"
 
     Private Shared Sub ForgetCachedId()
-        GetType(BSHardWare).GetField("Mystr", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, "")
+        GetType(BSHardWare).GetField("cachedId", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, "")
     End Sub
 
     <Fact>
