@@ -134,8 +134,7 @@ Partial Public Class BSCode
             If lastIndex <> -1 Then
                 ' Each character after the first uses a new Random seeded from the clock; the
                 ' modulo keeps Ticks within Integer range so CInt cannot overflow.
-                Dim Tick As Integer = CInt(DateTime.Now.Ticks Mod 2147483647)
-                rand = New Random(Tick)
+                rand = New Random(CInt(DateTime.Now.Ticks Mod Integer.MaxValue))
             End If
             ' t falls in 1..31.
             t = rand.[Next](31) + 1

@@ -13,14 +13,10 @@ Public Class BSHardWare
         Try
             Dim sql As New ManagementObjectSearcher("select      *      from      Win32_NetworkAdapterConfiguration")
             Dim result As ManagementObject
-            Dim sql2 As New ManagementObjectSearcher("Select MACAddress from  Win32_NetworkAdapter  WHERE  NetConnectionStatus   =   2")
-            Dim result2 As ManagementObject
-            Dim intI As Integer = -1
             ' Only IP-enabled adapters count, and the first one in WMI enumeration order with an
             ' acceptable MAC wins.
             For Each result In sql.Get()
                 If CBool(result("IPEnabled")) Then
-                    intI = intI + 1
                     ' An empty MAC and this one fixed value are both rejected.
                     If PropertyText(result("MACAddress")) <> "" And PropertyText(result("MACAddress")) <> "4D-69-63-72-6F-73-6F-66-74-20-50-72-6F-78-79-20-4D-61-63-20-41-64-64-72-65-73-73" Then
                         cachedId = PropertyText(result("MACAddress"))
@@ -28,10 +24,6 @@ Public Class BSHardWare
                     End If
                 End If
             Next
-            result = Nothing
-            sql = Nothing
-            result2 = Nothing
-            sql2 = Nothing
         Catch ex As Exception
         End Try
         ' Reached when no adapter qualifies or WMI throws; a random identifier kept under HKCU is
@@ -104,10 +96,6 @@ L1:
         Dim keyPath As String = "Software\SampleVendor\Client"
         Dim reg As Microsoft.Win32.RegistryKey = currentUser.OpenSubKey(keyPath, True)
         If reg Is Nothing Then reg = currentUser.CreateSubKey(keyPath)
-        If reg.GetValue("Id") Is Nothing Then
-            reg.SetValue("Id", PassId)
-        Else
-            reg.SetValue("Id", PassId)
-        End If
+        reg.SetValue("Id", PassId)
     End Sub
 End Class

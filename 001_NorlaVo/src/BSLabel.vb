@@ -570,8 +570,7 @@ Public Class BSLabel
     Private Function GetTXTSize(ByVal str As String, ByVal myfont As Font) As SizeF
 
         Using Graph As Graphics = Me.CreateGraphics()
-            Dim Size As SizeF = Graph.MeasureString(str, myfont)
-            Return Size
+            Return Graph.MeasureString(str, myfont)
         End Using
 
     End Function

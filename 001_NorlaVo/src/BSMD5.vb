@@ -11,12 +11,8 @@ Public Class BSMD5
                 pStream.Dispose()
                 Dim pMD5 As System.Security.Cryptography.MD5 = New System.Security.Cryptography.MD5CryptoServiceProvider()
                 Dim pHash() As Byte = pMD5.ComputeHash(ReadBuffer)
-                Dim str As String
                 ' Produces 32 lowercase hex characters; any error returns "" instead.
-                str = BitConverter.ToString(pHash)
-                str = str.Replace("-", "")
-                str = str.ToLower
-                Return str
+                Return BitConverter.ToString(pHash).Replace("-", "").ToLower
             End Using
         Catch ex As Exception
             Return ""
@@ -28,11 +24,7 @@ Public Class BSMD5
             ' Encoding.Default is the machine's ANSI code page, so the same text can hash
             ' differently on another system.
             Dim pHash() As Byte = pMD5.ComputeHash(System.Text.Encoding.Default.GetBytes(Value))
-            Dim str As String
-            str = BitConverter.ToString(pHash)
-            str = str.Replace("-", "")
-            str = str.ToLower
-            Return str
+            Return BitConverter.ToString(pHash).Replace("-", "").ToLower
         Catch ex As Exception
             Return ""
         End Try

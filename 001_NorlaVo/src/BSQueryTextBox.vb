@@ -394,7 +394,7 @@ Partial Public Class BSQueryTextBox
     Private Sub TextEdit1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextEdit1.KeyPress
         ' Setting Handled in KeyDown does not stop the carriage-return character. It is swallowed
         ' here so it never reaches the single-line TextBox.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
         End If
     End Sub

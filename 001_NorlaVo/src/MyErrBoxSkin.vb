@@ -27,7 +27,6 @@ Public Class 错误通知信息
         Dim titleBrush As SolidBrush = New SolidBrush(Color.FromArgb(100, 100, 100))
         Dim messageBrush As SolidBrush = New SolidBrush(Color.FromArgb(100, 100, 100))
         Dim locationPoint As Point = New Point(20, 20)
-        Dim borderPen = New Pen(Color.FromArgb(232, 232, 232), 1)
 
 
         With e.Graphics
@@ -54,7 +53,6 @@ Public Class 错误通知信息
         End With
         titleBrush.Dispose()
         messageBrush.Dispose()
-        borderPen.Dispose()
 
     End Sub
 

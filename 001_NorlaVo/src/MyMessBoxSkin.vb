@@ -29,7 +29,6 @@ Public Class 确认继续通知
         Dim titleBrush As SolidBrush = New SolidBrush(Color.FromArgb(100, 100, 100))
         Dim messageBrush As SolidBrush = New SolidBrush(Color.FromArgb(240, 65, 52))
         Dim locationPoint As Point = New Point(20, 20)
-        Dim borderPen = New Pen(Color.FromArgb(232, 232, 232), 1)
 
 
         With e.Graphics
@@ -56,7 +55,6 @@ Public Class 确认继续通知
         End With
         titleBrush.Dispose()
         messageBrush.Dispose()
-        borderPen.Dispose()
 
     End Sub
 

@@ -298,8 +298,7 @@ Public Class SpecialEffectsPanel
             For i = 0 To mySpotList.Length - 2
                 ' Starting j at i + 1 visits each pair once and skips joining a dot to itself.
                 For j = i + 1 To mySpotList.Length - 2
-                    Dim Len As Double = 0
-                    Len = distance(mySpotList(i).weizhi, mySpotList(j).weizhi) '两点距离
+                    Dim Len As Double = distance(mySpotList(i).weizhi, mySpotList(j).weizhi) '两点距离
                     If Len <= LianlineLong Then
                         Dim mypf(1) As PointF
                         mypf(0) = mySpotList(i).weizhi
@@ -308,7 +307,7 @@ Public Class SpecialEffectsPanel
                         ' 255 because Len is at most LianlineLong here. For example, with
                         ' LianlineLong 150 and Len 75, alpha is 255 - 127.5, which CInt rounds to
                         ' 128.
-                        Using myPen As New Pen(Color.FromArgb(CInt(255 - 255 * (Len / LianlineLong)), CInt(Lianlinecolor.R), CInt(Lianlinecolor.G), CInt(Lianlinecolor.B)), Lianlineland)
+                        Using myPen As New Pen(Color.FromArgb(CInt(255 - 255 * (Len / LianlineLong)), Lianlinecolor.R, Lianlinecolor.G, Lianlinecolor.B), Lianlineland)
                             g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
                             g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
                             g.DrawLines(myPen, mypf)
@@ -332,10 +331,8 @@ Public Class SpecialEffectsPanel
 
 
     Public Function distance(ByVal p1 As PointF, ByVal p2 As PointF) As Double
-        Dim uj As Double = 0
         ' This is the straight-line distance. For example, (0,0) and (3,4) give 5.
-        uj = Math.Sqrt((p1.X - p2.X) * (p1.X - p2.X) + (p1.Y - p2.Y) * (p1.Y - p2.Y))
-        Return uj
+        Return Math.Sqrt((p1.X - p2.X) * (p1.X - p2.X) + (p1.Y - p2.Y) * (p1.Y - p2.Y))
     End Function
 
 
@@ -449,8 +446,7 @@ Public Class SpecialEffectsPanel
             ' needs a width and height of at least 1 when this runs.
             mySpotList(i).weizhi.X = ran.Next(1, Size.Width)
             mySpotList(i).weizhi.Y = ran.Next(1, Size.Height)
-            Dim fx As Double = 0
-            fx = ran.Next(0, 360)
+            Dim fx As Double = ran.Next(0, 360)
             ' The direction is a whole number of degrees from 0 to 359, and the step length is
             ' always Speed. For example, fx 90 gives (0, Speed).
             mySpotList(i).x = CSng(Speed * Math.Cos(fx * Math.PI / 180))

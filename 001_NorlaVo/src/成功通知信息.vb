@@ -37,7 +37,6 @@ Public Class 成功通知信息
         Dim solidTitleTextBrush As SolidBrush = New SolidBrush(Color.FromArgb(100, 100, 100))
         Dim solidTextBrush As SolidBrush = New SolidBrush(Color.FromArgb(100, 100, 100))
         Dim drawLocation As Point = New Point(20, 20)
-        Dim ps As New Pen(Color.FromArgb(232, 232, 232), 1)
         With e.Graphics
             .CompositingMode = Drawing2D.CompositingMode.SourceOver
             .CompositingQuality = Drawing2D.CompositingQuality.HighQuality
@@ -59,7 +58,6 @@ Public Class 成功通知信息
         End With
         solidTitleTextBrush.Dispose()
         solidTextBrush.Dispose()
-        ps.Dispose()
     End Sub
 
     Private Sub 成功通知信息_Load(sender As Object, e As EventArgs) Handles Me.Load

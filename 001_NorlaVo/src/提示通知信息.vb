@@ -35,7 +35,6 @@ Public Class 提示通知信息
         Dim solidTitleTextBrush As SolidBrush = New SolidBrush(Color.FromArgb(100, 100, 100))
         Dim solidTextBrush As SolidBrush = New SolidBrush(Color.FromArgb(100, 100, 100))
         Dim drawLocation As Point = New Point(20, 20)
-        Dim ps As New Pen(Color.FromArgb(232, 232, 232), 1)
         With e.Graphics
             .CompositingMode = Drawing2D.CompositingMode.SourceOver
             .CompositingQuality = Drawing2D.CompositingQuality.HighQuality
@@ -56,7 +55,6 @@ Public Class 提示通知信息
         End With
         solidTitleTextBrush.Dispose()
         solidTextBrush.Dispose()
-        ps.Dispose()
     End Sub
 
     Private Sub 提示通知信息_Load(sender As Object, e As EventArgs) Handles Me.Load
