@@ -8,7 +8,6 @@ Public Class BSMD5
                 Dim ReadBuffer(pStream.Length - 1) As Byte
                 pStream.Read(ReadBuffer, 0, pStream.Length)
                 pStream.Close()
-                pStream.Dispose()
                 Dim pMD5 As System.Security.Cryptography.MD5 = New System.Security.Cryptography.MD5CryptoServiceProvider()
                 Dim pHash() As Byte = pMD5.ComputeHash(ReadBuffer)
                 ' Produces 32 lowercase hex characters; any error returns "" instead.

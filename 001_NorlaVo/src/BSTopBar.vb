@@ -335,10 +335,6 @@ Public Class BSTopBar
         ' Stops once every channel is back at its background value.
         If Me.BSBackColor.R - Me.BSColorR <= 0 And Me.BSBackColor.G - Me.BSColorG <= 0 And Me.BSBackColor.B - Me.BSColorB <= 0 Then
             Me.likai.Enabled = False
-        Else
-            If Me.BSColorR = Me.BSBackColor.R And Me.BSColorG = Me.BSBackColor.G And Me.BSColorB = Me.BSBackColor.B Then
-                Me.likai.Enabled = False
-            End If
         End If
         Me.Refresh()
     End Sub
